@@ -1,0 +1,90 @@
+Imports System.Data.OleDb
+Public Class ph_out_dist
+    Private Sub ph_out_dist_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        Me.DataTable4TableAdapter.Fill(Me.DataSet2.DataTable4)
+        Me.UNIT_TABLETableAdapter.Fill(Me.DataSet2.UNIT_TABLE)
+        Me.ITEM_TABLETableAdapter.Fill(Me.DataSet2.ITEM_TABLE)
+        distdate.Text = Date.Now.Date
+        listTable = DataTable4TableAdapter.GetData()
+        listgrd.DataSource = listTable
+        listgrd.Refresh()
+    End Sub
+    Private Sub closebtn_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles closebtn.Click
+        Me.Close()
+
+    End Sub
+
+    Private Sub GroupBox1_Enter(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles GroupBox1.Enter
+
+    End Sub
+    Dim listTable As DataTable
+    Private Sub distbtn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles distbtn.Click
+        Dim emno As Integer
+        Dim keyNO As Double
+        Dim unidNO As Integer
+        Dim Qun As Integer
+        Dim rowno As Integer
+
+        If quntxt.Text = Nothing Then
+            MsgBox("ادخل الكمية التي تريد اتلافها")
+            quntxt.Focus()
+            Exit Sub
+        ElseIf RESONTXT.Text = Nothing Then
+            MsgBox("ادخل سبب الاتلاف")
+            RESONTXT.Focus()
+            Exit Sub
+        End If
+        If listgrd.SelectedRows.Count = 0 Or listgrd.SelectedRows.Count > 1 Then
+            MsgBox("يجب تحديد سطر واحد")
+            listgrd.Focus()
+            Exit Sub
+        End If
+        ' The grid index doubles as the listTable index, which holds only while the grid shows
+        ' listTable rows in their stored order.
+        rowno = listgrd.SelectedRows(0).Index
+        Qun = listTable.Rows(rowno)("الكمية")
+        keyNO = listTable.Rows(listgrd.SelectedRows(0).Index)("التسلسلي")
+        If Qun < Val(quntxt.Text) Then
+            MsgBox("هذه الكمية غير موجوادة")
+            quntxt.Focus()
+            Exit Sub
+        End If
+        unidNO = UNIT_TABLETableAdapter.getdatabyname(listTable.Rows(listgrd.SelectedRows(0).Index)("الوحدة")).Rows(0)("UNIT_NO")
+        emno = ITEM_TABLETableAdapter.GetByName(listTable.Rows(listgrd.SelectedRows(0).Index)("المادة")).Rows(0)("ITEM_NO")
+        ' Writing off the whole amount removes the stock row outright.
+        If Qun = Val(quntxt.Text) Then
+            Me.AvailablE_DRUGSTableAdapter1.DeleteQuery(keyNO)
+            Me.DistrucT_PH_TABLETableAdapter1.Insert(unidNO, listTable.Rows(rowno)("الكمية"), RESONTXT.Text, appvar.user_table.Rows(0)("EM_NO"), CStr(emno), keyNO, Date.Now.Date)
+        Else
+            Dim res As Decimal
+            Dim ex_date As String
+            ' Remaining stock: 10 on hand minus 3 written off leaves 7, reinserted under the same
+            ' serial key with the old price.
+            res = listTable.Rows(rowno)("الكمية") - Val(quntxt.Text)
+            ' Read the expiry date before the delete below, since the row is gone afterward and
+            ' getbuSn would return no rows.
+            ex_date = AvailablE_DRUGSTableAdapter1.getbuSn(keyNO).Rows(0)("EX_DATE")
+            AvailablE_DRUGSTableAdapter1.DeleteQuery(keyNO)
+            AvailablE_DRUGSTableAdapter1.Insert(CStr(emno), CStr(unidNO), res, ex_date, listTable.Rows(rowno)("السعر"), CStr(keyNO))
+            Me.DistrucT_PH_TABLETableAdapter1.Insert(unidNO, Val(quntxt.Text), RESONTXT.Text, appvar.user_table.Rows(0)("EM_NO"), CStr(emno), keyNO, Date.Now.Date)
+
+        End If
+        MsgBox("تم الاتلاف بنجاح")
+        ' Reload so the grid shows the changed quantities.
+        listTable = DataTable4TableAdapter.GetData()
+        listgrd.DataSource = listTable
+        listgrd.Refresh()
+
+
+    End Sub
+
+    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+        listTable.Rows.Clear()
+        listTable.Columns.Clear()
+        ' Sends list positions plus one; with nothing selected SelectedIndex is -1, so 0 is sent.
+        listTable = DataTable4TableAdapter.GetDataby(lstunit.SelectedIndex + 1, lstitem.SelectedIndex + 1)
+        listgrd.DataSource = listTable
+        listgrd.Refresh()
+
+    End Sub
+End Class
