@@ -71,7 +71,7 @@ Public Class login
             Me.CliniC_STUFF_TABLETableAdapter.Fill(Me.DataSet1.CLINIC_STUFF_TABLE)
         Catch ex As Exception
             setting.ShowDialog(Me)
-            Me.Dispose()
+            Me.Close()
         End Try
 
     End Sub

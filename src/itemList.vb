@@ -1,0 +1,53 @@
+Public Class itemList
+    ''' <summary>
+    ''' Rows here match ListBox1 items by index; getname and getnumber read the selected row that
+    ''' way.
+    ''' </summary>
+    Dim sometable As DataTable
+    Private Sub itemList_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        Me.IteM_TABLETableAdapter.Fill(Me.DataSet1.ITEM_TABLE)
+
+        ListBox1.Items.Clear()
+        sometable = IteM_TABLETableAdapter.GetData
+        For i = 0 To sometable.Rows.Count - 1
+            ListBox1.Items.Add(sometable.Rows(i).Item("ITEM_NAME"))
+        Next
+
+    End Sub
+
+    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+        If TextBox1.Text = Nothing Then MsgBox("لا تسطيع اضافة حقل فارغ") : Exit Sub
+
+        ' The new number is row count plus one, as the unit and item lists pass position plus one.
+        IteM_TABLETableAdapter.Insert(CStr(DataSet1.ITEM_TABLE.Rows.Count + 1), TextBox1.Text)
+        Me.IteM_TABLETableAdapter.Fill(Me.DataSet1.ITEM_TABLE)
+
+        ListBox1.Items.Clear()
+        sometable = IteM_TABLETableAdapter.GetData
+        For i = 0 To sometable.Rows.Count - 1
+            ListBox1.Items.Add(sometable.Rows(i).Item("ITEM_NAME"))
+        Next
+    End Sub
+
+    Private Sub ListBox1_MouseDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles ListBox1.MouseDoubleClick
+        If ListBox1.Items.Count = 0 Or ListBox1.SelectedIndex = -1 Then
+        Else
+            ' Hidden, not closed, so the caller can still read the selection.
+            Me.Hide()
+        End If
+    End Sub
+    Function getname() As String
+        Return sometable.Rows(ListBox1.SelectedIndex).Item("ITEM_NAME").ToString
+    End Function
+    Function getnumber() As Integer
+        Return CInt(sometable.Rows(ListBox1.SelectedIndex).Item("ITEM_NO"))
+    End Function
+    Private Sub TextBox1_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox1.TextChanged
+        ' Keeps sometable matching the filtered list.
+        sometable = IteM_TABLETableAdapter.NameSearch(TextBox1.Text & "%")
+        ListBox1.Items.Clear()
+        For i = 0 To sometable.Rows.Count - 1
+            ListBox1.Items.Add(sometable.Rows(i).Item("ITEM_NAME"))
+        Next
+    End Sub
+End Class
