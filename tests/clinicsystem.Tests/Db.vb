@@ -4,7 +4,7 @@ Imports System.Data.SqlClient
 
 Module Db
     Public Sub Use()
-        Global.clinic_system.My.MySettings.Default.clinicDatabaseConnectionString = "Data Source=127.0.0.1,14330;Initial Catalog=clinicDatabase;User ID=sa;Password=clinic"
+        Global.clinic_system.My.MySettings.Default.clinicDatabaseConnectionString = "Data Source=127.0.0.1," & Environment.GetEnvironmentVariable("CLINIC_TEST_PORT") & ";Initial Catalog=clinicDatabase;User ID=sa;Password=clinic"
     End Sub
 
     ''' <summary>Runs sql with values as @p0, @p1…</summary>
