@@ -29,6 +29,20 @@ Module Ui
         End Using
     End Sub
 
+    ''' <summary>Types key into control, as its KeyPress handlers see it.</summary>
+    Public Sub Press(ByVal control As Control, ByVal key As Char)
+        Raise(control, "OnKeyPress", New KeyPressEventArgs(key))
+    End Sub
+
+    ''' <summary>Double-clicks control, as its MouseDoubleClick handlers see it.</summary>
+    Public Sub DoubleClick(ByVal control As Control)
+        Raise(control, "OnMouseDoubleClick", New MouseEventArgs(MouseButtons.Left, 2, 1, 1, 0))
+    End Sub
+
+    Private Sub Raise(ByVal control As Control, ByVal method As String, ByVal args As EventArgs)
+        GetType(Control).GetMethod(method, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(control, {args})
+    End Sub
+
     Private Sub Tick(ByVal started As Date)
         For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
             If Not f.Visible OrElse handled.Contains(f) Then Continue For
