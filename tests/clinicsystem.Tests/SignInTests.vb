@@ -24,11 +24,34 @@ Public Class SignInTests
     End Sub
 
     <Fact>
-    Public Sub WrongPasswordTakesATry()
-        Using f As login = SignIn("admin", "wrong")
-            Assert.Contains("لديك4", Ui.Messages.Single())
-            Assert.True(f.Visible)
-        End Using
+    Public Sub FiveWrongPasswordsEndSignIn()
+        Dim f As New login
+        Ui.Run(Sub()
+                   f.Show()
+                   For i As Integer = 1 To 5
+                       f.UsernameTextBox.Text = "admin"
+                       f.PasswordTextBox.Text = "wrong"
+                       f.OK.PerformClick()
+                   Next
+               End Sub)
+        Assert.Contains("لديك4", Ui.Messages.First())
+        Assert.Equal(5, Ui.Messages.Count)
+        Assert.True(f.IsDisposed)
+    End Sub
+
+    <Fact>
+    Public Sub UnreachableDatabaseOpensSettingsThatAreKept()
+        Dim settings = Global.clinic_system.My.MySettings.Default
+        settings.clinicDatabaseConnectionString = "Data Source=127.0.0.1,1;Initial Catalog=clinicDatabase;User ID=sa;Password=clinic;Connect Timeout=1"
+        Dim server As String = "127.0.0.1," & Environment.GetEnvironmentVariable("CLINIC_TEST_PORT")
+        Ui.Answer(Of setting)(Sub(f)
+                                  f.ServerTxt.Text = server
+                                  f.SaveBtn.PerformClick()
+                              End Sub)
+        Ui.Run(Sub() Call New login().Show())
+        settings.Reload()
+        Assert.Contains("Data Source=" & server & ";", settings.clinicDatabaseConnectionString)
+        Assert.Contains("Initial Catalog=clinicDatabase;", settings.clinicDatabaseConnectionString)
     End Sub
 
     <Fact>

@@ -14,6 +14,28 @@ Public Class StartTests
     End Sub
 
     <Fact>
+    Public Sub NoRunsLeftDisablesTry()
+        Registry.SetValue("HKEY_CLASSES_ROOT\Torrezo_Products", "ProductPass", "a")
+        Using gate As New Verification
+            gate.Show()
+            Assert.Equal("&Try(0)", gate.Button1.Text)
+            Assert.False(gate.Button1.Enabled)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub WrongActivationCodeEndsProgram()
+        Dim gate As New Verification
+        gate.Show()
+        gate.Button2.PerformClick()
+        Assert.True(gate.GroupBox1.Visible)
+        gate.TextBox1.Text = "0000000000"
+        Ui.Run(Sub() gate.Button3.PerformClick())
+        Assert.Equal("Sorry, i've to close program", Ui.Messages.Single())
+        Assert.True(gate.IsDisposed)
+    End Sub
+
+    <Fact>
     Public Sub TryOpensMainWindowAndSignIn()
         Db.Use()
         Registry.ClassesRoot.DeleteSubKeyTree("Torrezo_Products", False)

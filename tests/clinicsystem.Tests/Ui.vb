@@ -25,6 +25,8 @@ Module Ui
             Finally
                 timer.Stop()
                 answers.Clear()
+                ' Under Mono, Application.Exit leaves a quit message that would end the next dialog.
+                Application.DoEvents()
             End Try
         End Using
     End Sub
