@@ -34,8 +34,9 @@ Public Class IllList
     Private Sub ListBox1_MouseDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles ListBox1.MouseDoubleClick
         If ListBox1.Items.Count = 0 Or ListBox1.SelectedIndex = -1 Then
         Else
-            ' Hidden, not closed, so the caller can still read the selection.
-            Me.Hide()
+            ' Ends the dialog without closing it, so the caller can still read the selection. Under
+            ' Mono, hiding the dialog left its owner disabled.
+            Me.DialogResult = DialogResult.OK
         End If
     End Sub
     Function getname() As String

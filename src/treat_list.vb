@@ -34,9 +34,9 @@ Public Class treat_list
 
         Else
 
-            ' Hide keeps the selection and sometable alive so the caller can still read getname
-            ' and getnumber.
-            Me.Hide()
+            ' Ending the dialog keeps the selection and sometable alive so the caller can still read
+            ' getname and getnumber. Under Mono, hiding the dialog left its owner disabled.
+            Me.DialogResult = DialogResult.OK
 
         End If
     End Sub
