@@ -32,12 +32,13 @@ Public Class itemList
     Private Sub ListBox1_MouseDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles ListBox1.MouseDoubleClick
         If ListBox1.Items.Count = 0 Or ListBox1.SelectedIndex = -1 Then
         Else
-            ' Hidden, not closed, so the caller can still read the selection.
-            Me.Hide()
+            ' Ending the dialog hides it, not closes it, so the caller can still read the selection;
+            ' under Mono only this, not Hide, enables the forms that the dialog disabled again.
+            Me.DialogResult = DialogResult.OK
         End If
     End Sub
     Function getname() As String
-        Return sometable.Rows(ListBox1.SelectedIndex).Item("ITEM_NAME").ToString
+        Return sometable.Rows(ListBox1.SelectedIndex).Item("ITEM_NAME").ToString.Trim
     End Function
     Function getnumber() As Integer
         Return CInt(sometable.Rows(ListBox1.SelectedIndex).Item("ITEM_NO"))

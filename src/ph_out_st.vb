@@ -11,7 +11,7 @@ Public Class ph_out_st
     End Sub
 
 
-    Private Sub btnclose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnclose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnclose.Click
 
         Me.Close()
     End Sub
