@@ -77,9 +77,6 @@ Public Class ph_out_em
             End If
         End If
     End Sub
-    Private Sub btnclose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnclose.Click
-        Me.Close()
-    End Sub
     Private Sub ph_out_em_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Me.DataTable4TableAdapter1.Fill(Me.DataSet2.DataTable4)
         Me.UNIT_TABLETableAdapter.Fill(Me.DataSet2.UNIT_TABLE)
