@@ -10,8 +10,9 @@ Public Class EmployeeSearch
     End Function
     Private Sub ListBox1_MouseDoubleClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles ListBox1.MouseDoubleClick
         If ListBox1.Items.Count = 0 Or ListBox1.SelectedIndex = -1 Then Exit Sub
-        ' Hidden, not closed, so the caller can still read the selection through the getters.
-        Me.Hide()
+        ' Ends the dialog without closing the form, so the caller can still read the selection
+        ' through the getters.
+        Me.DialogResult = DialogResult.OK
     End Sub
     Private Sub TextBox1_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox1.TextChanged
         ListBox1.Items.Clear()

@@ -106,10 +106,10 @@ Public Class createForm
     Private Sub createForm_Shown(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Shown
         If Not (PNumberTxt.Text = Nothing) Then
             PNumberTxt.Focus()
-            ' When the caller has already filled the university number, focusing the box and
-            ' sending Enter runs the same lookup as typing it. Focus must come first so the key
-            ' reaches PNumberTxt.
-            SendKeys.Send(Convert.ToChar(13))
+            ' When the caller has already filled the university number, Enter on the box runs
+            ' the same lookup as typing it. It is handed to the box itself: under Mono, SendKeys
+            ' types into the window that was active before this one.
+            TextBox1_KeyPress(PNumberTxt, New KeyPressEventArgs(ChrW(13)))
         End If
     End Sub
 End Class

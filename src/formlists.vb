@@ -68,13 +68,11 @@ Public Class formlists
     End Sub
 
     Private Sub اصدارToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles اصدارToolStripMenuItem.Click
-        createForm.Show()
         createForm.PNumberTxt.Text = stnumbertxt.Text
         createForm.Focus()
         createForm.PNumberTxt.Focus()
-        ' The form is shown first so its fields can be set and focused, then hidden, because
-        ' ShowDialog fails on a form that is already visible.
-        createForm.Hide()
+        ' The number is set before the dialog opens, so its Shown handler runs the lookup. A form
+        ' shown and hidden first would be disabled by its own ShowDialog under Mono.
         createForm.ShowDialog(Me)
 
         ' Only the issued list is reloaded, and it is reloaded even if nothing was issued.
@@ -88,11 +86,9 @@ Public Class formlists
 
     Private Sub prback_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles prback.Click
 
-        formretrival.Show()
         formretrival.PNumberTxt.Text = stnumbertxt.Text
         formretrival.Focus()
         formretrival.PNumberTxt.Focus()
-        formretrival.Hide()
         formretrival.ShowDialog(Me)
 
         ' Only the returned list is reloaded after the dialog closes.

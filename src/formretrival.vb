@@ -53,16 +53,16 @@ Public Class formretrival
     End Sub
 
     Private Sub formretrival_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
-        Me.takenformdate.Text = Date.Now.ToString
+        Me.takenformdate.Text = Date.Now.ToShortDateString
     End Sub
 
     Private Sub formretrival_Shown(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Shown
         If PNumberTxt.Text <> Nothing Then
             PNumberTxt.Focus()
-            ' Enter is sent only when the caller filled PNumberTxt before showing, so the KeyPress
-            ' lookup runs on its own; the Focus call must come first because SendKeys types into
-            ' the focused control.
-            SendKeys.Send(Convert.ToChar(13))
+            ' Enter is handed to PNumberTxt only when the caller filled it before showing, so the
+            ' KeyPress lookup runs on its own (under Mono, SendKeys types into the window that was
+            ' active before this one).
+            PNumberTxt_KeyPress(PNumberTxt, New KeyPressEventArgs(ChrW(13)))
         End If
     End Sub
 
