@@ -21,20 +21,21 @@ Public Class StudentsAndEmployeesTests
     <Fact>
     Public Sub IssueAFormToAStudentFoundByName()
         Student("4101", "سعاد الحربي", 1, "4101")
-        Dim f As New createForm
-        Ui.Answer(Of st_search)(Sub(s)
-                                    s.TextBox1.Text = "سعاد"
-                                    s.ListBox1.SelectedIndex = 0
-                                    Ui.DoubleClick(s.ListBox1)
-                                End Sub)
-        Ui.Run(Sub()
-                   f.Show()
-                   f.Button2.PerformClick()
-                   f.formNo.Text = "71"
-                   f.Button1.PerformClick()
-               End Sub)
-        Assert.Equal({"تم اضافة النموذج بنجاح"}, Ui.Messages)
-        Assert.Equal({"71"}, Forms("4101", 1))
+        Using f As New createForm
+            Ui.Answer(Of st_search)(Sub(s)
+                                        s.TextBox1.Text = "سعاد الحر"
+                                        s.ListBox1.SelectedIndex = 0
+                                        Ui.DoubleClick(s.ListBox1)
+                                    End Sub)
+            Ui.Run(Sub()
+                       f.Show()
+                       f.Button2.PerformClick()
+                       f.formNo.Text = "71"
+                       f.Button1.PerformClick()
+                   End Sub)
+            Assert.Equal({"تم اضافة النموذج بنجاح"}, Ui.Messages)
+            Assert.Equal({"71"}, Forms("4101", 1))
+        End Using
     End Sub
 
     <Fact>
@@ -57,16 +58,17 @@ Public Class StudentsAndEmployeesTests
     Public Sub TakeAFormBackByHealthNumber()
         Student("4103", "منى سالم", 1, "4103")
         FormOperation("4103", 1, "73")
-        Dim f As New formretrival
-        Ui.Run(Sub()
-                   f.Show()
-                   f.healthNoTxt.Text = "00004103"
-                   Ui.Press(f.healthNoTxt, ChrW(13))
-                   f.formNo.Text = "73"
-                   f.Button1.PerformClick()
-               End Sub)
-        Assert.Equal({"تم ارجاع النموذج بنجاح"}, Ui.Messages)
-        Assert.Equal({"73"}, Forms("4103", 0))
+        Using f As New formretrival
+            Ui.Run(Sub()
+                       f.Show()
+                       f.healthNoTxt.Text = "00004103"
+                       Ui.Press(f.healthNoTxt, ChrW(13))
+                       f.formNo.Text = "73"
+                       f.Button1.PerformClick()
+                   End Sub)
+            Assert.Equal({"تم ارجاع النموذج بنجاح"}, Ui.Messages)
+            Assert.Equal({"73"}, Forms("4103", 0))
+        End Using
     End Sub
 
     <Fact>
@@ -122,20 +124,21 @@ Public Class StudentsAndEmployeesTests
     <Fact>
     Public Sub RegisterAnEmployeeFoundByName()
         Db.Execute("INSERT INTO COLLEGE_EMP_TABLE VALUES ('4201', 'نبيل يوسف', 1)")
-        Dim f As New new_clinic_emp
-        Ui.Answer(Of EmployeeSearch)(Sub(s)
-                                         s.TextBox1.Text = "نبيل"
-                                         s.ListBox1.SelectedIndex = 0
-                                         Ui.DoubleClick(s.ListBox1)
-                                     End Sub)
-        Ui.Run(Sub()
-                   f.Show()
-                   f.adsearchbtn.PerformClick()
-                   Fill(f)
-                   f.Button2.PerformClick()
-               End Sub)
-        Assert.Equal({"تم اضافة الموظف الى العيادة بنجاح"}, Ui.Messages)
-        Assert.Equal(1, Clinic("4201"))
+        Using f As New new_clinic_emp
+            Ui.Answer(Of EmployeeSearch)(Sub(s)
+                                             s.TextBox1.Text = "نبيل يوسف"
+                                             s.ListBox1.SelectedIndex = 0
+                                             Ui.DoubleClick(s.ListBox1)
+                                         End Sub)
+            Ui.Run(Sub()
+                       f.Show()
+                       f.adsearchbtn.PerformClick()
+                       Fill(f)
+                       f.Button2.PerformClick()
+                   End Sub)
+            Assert.Equal({"تم اضافة الموظف الى العيادة بنجاح"}, Ui.Messages)
+            Assert.Equal(1, Clinic("4201"))
+        End Using
     End Sub
 
     Private Function Clinic(ByVal number As String) As Integer
