@@ -10,6 +10,12 @@ Public Class StudentsAndEmployeesTests
         If healthNo IsNot Nothing Then Db.Execute("INSERT INTO CLINIC_STUDENT_TABLE (ST_NO, HEALTH_NO, BLOOD_GROUP) VALUES (@p0, @p1, 'O+')", number, healthNo)
     End Sub
 
+    ''' <summary>Enter in box as the message loop hands it on: first to the form's dialog keys, then to KeyPress.</summary>
+    Private Sub Enter(ByVal box As Control)
+        Dim key As Message = Message.Create(box.Handle, &H100, New IntPtr(Keys.Enter), IntPtr.Zero)
+        If Not box.PreProcessMessage(key) Then Ui.Press(box, ChrW(13))
+    End Sub
+
     Private Sub FormOperation(ByVal healthNo As String, ByVal type As Integer, ByVal formNo As String)
         Db.Execute("INSERT INTO FORM_TABLE VALUES (@p0, @p1, @p2, @p3)", New Date(2024, 3, 1), healthNo, type, formNo)
     End Sub
@@ -45,7 +51,7 @@ Public Class StudentsAndEmployeesTests
             Ui.Run(Sub()
                        f.Show()
                        f.PNumberTxt.Text = "4102"
-                       Ui.Press(f.PNumberTxt, ChrW(13))
+                       Enter(f.PNumberTxt)
                        f.formNo.Text = "72"
                        f.Button1.PerformClick()
                    End Sub)
@@ -62,7 +68,7 @@ Public Class StudentsAndEmployeesTests
             Ui.Run(Sub()
                        f.Show()
                        f.healthNoTxt.Text = "00004103"
-                       Ui.Press(f.healthNoTxt, ChrW(13))
+                       Enter(f.healthNoTxt)
                        f.formNo.Text = "73"
                        f.Button1.PerformClick()
                    End Sub)
@@ -80,7 +86,7 @@ Public Class StudentsAndEmployeesTests
             Ui.Run(Sub()
                        f.Show()
                        f.PNumberTxt.Text = "4104"
-                       Ui.Press(f.PNumberTxt, ChrW(13))
+                       Enter(f.PNumberTxt)
                        f.formNo.Text = "74"
                        f.Button1.PerformClick()
                    End Sub)
@@ -99,7 +105,7 @@ Public Class StudentsAndEmployeesTests
             Ui.Run(Sub()
                        f.Show()
                        f.stnumbertxt.Text = "00000004106"
-                       Ui.Press(f.stnumbertxt, ChrW(13))
+                       Enter(f.stnumbertxt)
                    End Sub)
             Assert.Equal(2, f.ListBox1.Items.Count)
             Assert.Contains(" 75 ", f.ListBox2.Items.Cast(Of String)().Single())
@@ -162,7 +168,7 @@ Public Class StudentsAndEmployeesTests
                 Ui.Run(Sub()
                            f.Show()
                            f.emnumbertxt.Text = c(0)
-                           Ui.Press(f.emnumbertxt, ChrW(13))
+                           Enter(f.emnumbertxt)
                            Fill(f)
                            f.Button2.PerformClick()
                        End Sub)
