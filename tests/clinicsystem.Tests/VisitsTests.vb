@@ -105,13 +105,13 @@ Public Class VisitsTests
 
     <Fact>
     Public Sub MedicineListShowsTheStock()
-        Db.Execute("INSERT INTO ITEM_TABLE VALUES ('5101', 'شراب السعال')")
+        Db.Execute("INSERT INTO ITEM_TABLE VALUES ('5101', 'دواء الحلق')")
         Db.Execute("INSERT INTO UNIT_TABLE VALUES ('51', 'زجاجة')")
         Db.Execute("INSERT INTO AVAILABLE_DRUGS VALUES ('5101', '51', 30, @p0, 2.5, '5101')", New Date(2027, 1, 31))
         Using f As New doctoremfrm
             f.Show()
             Dim stock As DataRow = f.DataSet2.DataTable2.Rows.Cast(Of DataRow)().Single(Function(r) r("الرقم التسلسلي").ToString() = "5101")
-            Assert.Equal({"شراب السعال", "زجاجة", "30"}, {"اسم الدواء", "الوحدة", "الكمية"}.Select(Function(c) stock(c).ToString().Trim()))
+            Assert.Equal({"دواء الحلق", "زجاجة", "30"}, {"اسم الدواء", "الوحدة", "الكمية"}.Select(Function(c) stock(c).ToString().Trim()))
             Assert.Equal(New Date(2027, 1, 31), stock("تاريخ الانتهاء"))
         End Using
     End Sub
