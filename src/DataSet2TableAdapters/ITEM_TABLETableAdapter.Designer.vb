@@ -109,7 +109,7 @@ Namespace DataSet2TableAdapters
             Me._commandCollection = New Global.System.Data.SqlClient.SqlCommand(3) {}
             Me._commandCollection(0) = New Global.System.Data.SqlClient.SqlCommand()
             Me._commandCollection(0).Connection = Me.Connection
-            Me._commandCollection(0).CommandText = "SELECT ITEM_NO, ITEM_NAME FROM dbo.ITEM_TABLE"
+            Me._commandCollection(0).CommandText = "SELECT ITEM_NO, ITEM_NAME FROM dbo.ITEM_TABLE ORDER BY CAST(ITEM_NO AS int)"
             Me._commandCollection(0).CommandType = Global.System.Data.CommandType.Text
             Me._commandCollection(1) = New Global.System.Data.SqlClient.SqlCommand()
             Me._commandCollection(1).Connection = Me.Connection

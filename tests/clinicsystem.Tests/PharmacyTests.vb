@@ -217,8 +217,8 @@ Public Class PharmacyTests
         Stock("لصقة", 3, 1)
         Using f As New ph_out_dist
             f.Show()
-            f.lstunit.SelectedIndex = f.lstunit.Items.Count - 1 - 1
-            f.lstitem.SelectedIndex = f.lstitem.Items.Count - 1 - 1
+            f.lstunit.SelectedIndex = f.DataSet2.UNIT_TABLE.Rows.Cast(Of DataRow)().ToList().FindIndex(Function(r) r("UNIT_NAME").ToString.Trim = "قطرة")
+            f.lstitem.SelectedIndex = f.DataSet2.ITEM_TABLE.Rows.Cast(Of DataRow)().ToList().FindIndex(Function(r) r("ITEM_NAME").ToString.Trim = "قطرة")
             f.Button1.PerformClick()
             Assert.Equal({serial}, f.listgrd.Rows.Cast(Of DataGridViewRow)().Select(Function(r) r.Cells("التسلسلي").Value.ToString.Trim))
         End Using

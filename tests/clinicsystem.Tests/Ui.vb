@@ -2,6 +2,8 @@
 ' that it opens and records and closes every message box, so that no modal window hangs the run.
 Imports System.Reflection
 
+<Assembly: DisposeForms>
+
 Module Ui
     Public ReadOnly Messages As New List(Of String)
     Private ReadOnly answers As New List(Of KeyValuePair(Of Type, Action(Of Form)))
@@ -68,3 +70,20 @@ Module Ui
         Next
     End Sub
 End Module
+
+''' <summary>
+''' Disposes the forms that a test leaves open. Under Mono, the finalizer of a form that another
+''' form owns fails and stops the run.
+''' </summary>
+<AttributeUsage(AttributeTargets.Assembly)>
+Public Class DisposeFormsAttribute
+    Inherits Xunit.Sdk.BeforeAfterTestAttribute
+
+    Public Overrides Sub After(ByVal methodUnderTest As MethodInfo)
+        Dim forms As Object = Global.clinic_system.My.MyProject.Forms
+        Dim defaults = forms.GetType().GetFields(BindingFlags.Public Or BindingFlags.Instance).Select(Function(field) field.GetValue(forms))
+        For Each f As Form In Application.OpenForms.Cast(Of Form)().Concat(defaults.OfType(Of Form)()).ToList()
+            f.Dispose()
+        Next
+    End Sub
+End Class

@@ -105,9 +105,12 @@ Public Class VisitsTests
 
     <Fact>
     Public Sub MedicineListShowsTheStock()
-        Db.Execute("INSERT INTO ITEM_TABLE VALUES ('5101', 'دواء الحلق')")
-        Db.Execute("INSERT INTO UNIT_TABLE VALUES ('51', 'زجاجة')")
-        Db.Execute("INSERT INTO AVAILABLE_DRUGS VALUES ('5101', '51', 30, @p0, 2.5, '5101')", New Date(2027, 1, 31))
+        ' Items and units are numbered as the program numbers them, row count + 1.
+        Dim item As Integer = New clinic_system.DataSet2TableAdapters.ITEM_TABLETableAdapter().GetData().Rows.Count + 1
+        Dim unit As Integer = New clinic_system.DataSet2TableAdapters.UNIT_TABLETableAdapter().GetData().Rows.Count + 1
+        Db.Execute("INSERT INTO ITEM_TABLE VALUES (@p0, 'دواء الحلق')", item.ToString)
+        Db.Execute("INSERT INTO UNIT_TABLE VALUES (@p0, 'زجاجة')", unit.ToString)
+        Db.Execute("INSERT INTO AVAILABLE_DRUGS VALUES (@p0, @p1, 30, @p2, 2.5, '5101')", item.ToString, unit.ToString, New Date(2027, 1, 31))
         Using f As New doctoremfrm
             f.Show()
             Dim stock As DataRow = f.DataSet2.DataTable2.Rows.Cast(Of DataRow)().Single(Function(r) r("الرقم التسلسلي").ToString() = "5101")
