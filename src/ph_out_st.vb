@@ -84,7 +84,7 @@ Public Class ph_out_st
 
 
     Private Sub btnout_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnout.Click
-        If TextBox2.Enabled = True Then
+        If TextBox1.Enabled = True Then
             MsgBox("ادخل رقم الطالب")
             Exit Sub
         End If

@@ -159,6 +159,7 @@ Public Class PharmacyTests
         Db.Execute("INSERT INTO COLLEGE_ST_TABLE (ST_NO, ST_NAME, ISPAID) VALUES ('6611', 'طالب بلا ملف', 1)")
         Db.Execute("INSERT INTO COLLEGE_ST_TABLE (ST_NO, ST_NAME, ISPAID) VALUES ('6612', 'طالب لم يدفع', 0)")
         Db.Execute("INSERT INTO CLINIC_STUDENT_TABLE (ST_NO, HEALTH_NO, BLOOD_GROUP) VALUES ('6612', '6613', 'O+')")
+        Dim serial As String = Stock("كبسولات", 5, 2)
         Using f As New ph_out_st
             Ui.Run(Sub()
                        f.Show()
@@ -166,10 +167,14 @@ Public Class PharmacyTests
                            f.TextBox1.Text = number
                            Ui.Press(f.TextBox1, ChrW(13))
                        Next
+                       Pick(f.listgrd, serial)
+                       f.quntxt.Text = "5"
+                       f.btnout.PerformClick()
                    End Sub)
-            Assert.Equal({"لا يوجد لهذا الطالب ملف بالعيادة", "الطالب لم يدفع لهذا الفصل"}, Ui.Messages)
+            Assert.Equal({"لا يوجد لهذا الطالب ملف بالعيادة", "الطالب لم يدفع لهذا الفصل", "ادخل رقم الطالب"}, Ui.Messages)
             Assert.True(f.TextBox1.Enabled)
         End Using
+        Assert.Equal(5, Quantity(serial).Rows(0)(0))
     End Sub
 
     <Fact>
