@@ -5,8 +5,20 @@
 ''' </summary>
 Public Class mainfrm
 
-    Private Sub mainfrm_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        login.ShowDialog()
+    ''' <summary>
+    ''' Sign-in starts once the window is shown, so that its Application.Exit does not dispose this
+    ''' window in the middle of Show. Under Mono, an Application.Exit that sign-in makes in its Load,
+    ''' before its own message loop runs, is taken by that loop and leaves the program running with
+    ''' no window, so a sign-in that ends without an account ends the program here. Sign-in is
+    ''' disposed first, since under Mono its finalizer fails once the window it belonged to is gone.
+    ''' </summary>
+    Private Sub mainfrm_Shown(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Shown
+        Dim signIn As login = login
+        signIn.ShowDialog()
+        If appvar.user_table.Rows.Count <> 1 Then
+            signIn.Dispose()
+            End
+        End If
     End Sub
 
     Private Sub mainfrm_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed

@@ -1,3 +1,5 @@
+Imports System.Reflection
+
 Public Class SignInTests
 
     Public Sub New()
@@ -42,6 +44,7 @@ Public Class SignInTests
     <Fact>
     Public Sub UnreachableDatabaseOpensSettingsThatAreKept()
         Dim settings = Global.clinic_system.My.MySettings.Default
+        Dim userConfig As String = UseProgramConfig(settings)
         settings.clinicDatabaseConnectionString = "Data Source=127.0.0.1,1;Initial Catalog=clinicDatabase;User ID=sa;Password=clinic;Connect Timeout=1"
         Dim server As String = "127.0.0.1," & Environment.GetEnvironmentVariable("CLINIC_TEST_PORT")
         Ui.Answer(Of setting)(Sub(f)
@@ -52,7 +55,26 @@ Public Class SignInTests
         settings.Reload()
         Assert.Contains("Data Source=" & server & ";", settings.clinicDatabaseConnectionString)
         Assert.Contains("Initial Catalog=clinicDatabase;", settings.clinicDatabaseConnectionString)
+        IO.Directory.Delete(userConfig, True)
     End Sub
+
+    ''' <summary>
+    ''' Under Mono, My.Settings read the config file beside the entry assembly, which the test host
+    ''' does not have. This points them at the program's own config and at a new user config in the
+    ''' folder it returns, as in the program's first start.
+    ''' </summary>
+    Private Function UseProgramConfig(ByVal settings As Configuration.ApplicationSettingsBase) As String
+        Dim flags As BindingFlags = BindingFlags.NonPublic Or BindingFlags.Instance
+        Dim provider As Object = settings.Properties("clinicDatabaseConnectionString").Provider
+        Dim files As Object = provider.GetType().GetField("impl", flags).GetValue(provider)
+        files.GetType().GetMethod("CreateExeMap", flags).Invoke(files, Nothing)
+        Dim map As Configuration.ExeConfigurationFileMap = files.GetType().GetField("exeMapCurrent", flags).GetValue(files)
+        Dim folder As String = IO.Directory.CreateDirectory(IO.Path.Combine(IO.Path.GetTempPath(), Guid.NewGuid().ToString())).FullName
+        map.ExeConfigFilename = GetType(setting).Assembly.Location & ".config"
+        map.RoamingUserConfigFilename = IO.Path.Combine(folder, "roaming.config")
+        map.LocalUserConfigFilename = IO.Path.Combine(folder, "user.config")
+        Return folder
+    End Function
 
     <Fact>
     Public Sub InactiveAccountIsRefused()
