@@ -21,8 +21,20 @@ Public Class mainfrm
         End If
     End Sub
 
+    ''' <summary>
+    ''' Under Mono, a dialog is only hidden when it closes, and a form left undisposed is finalized
+    ''' at exit, after the form that owns it, and fails there; so every default form is disposed
+    ''' here. Saving on exit is turned off, since Mono saves a setting that still holds its default
+    ''' as empty, which the next start would take as the connection; the settings dialog saves its
+    ''' own changes.
+    ''' </summary>
     Private Sub mainfrm_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+        My.Application.SaveMySettingsOnExit = False
         Application.Exit()
+        For Each field As Reflection.FieldInfo In My.Forms.GetType().GetFields()
+            Dim f As Form = TryCast(field.GetValue(My.Forms), Form)
+            If f IsNot Nothing AndAlso f IsNot Me Then f.Dispose()
+        Next
     End Sub
 
     ''' <summary>

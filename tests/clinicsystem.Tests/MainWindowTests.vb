@@ -4,7 +4,9 @@ Public Class MainWindowTests
     Public Sub MenuOpensEveryScreenAndClosingEndsProgram()
         Db.Use()
         Dim main As New mainfrm
+        Dim signIn As login = Nothing
         Ui.Answer(Of login)(Sub(f)
+                                signIn = f
                                 f.UsernameTextBox.Text = "admin"
                                 f.PasswordTextBox.Text = "admin"
                                 f.OK.PerformClick()
@@ -31,6 +33,9 @@ Public Class MainWindowTests
         Next
         Ui.Run(Sub() main.Close())
         Assert.Empty(Application.OpenForms)
+        ' Sign-in was only hidden when it closed; left undisposed, it fails in its finalizer at exit.
+        Assert.True(signIn.IsDisposed)
+        Assert.False(Global.clinic_system.My.MyProject.Application.SaveMySettingsOnExit)
     End Sub
 
     <Fact>
