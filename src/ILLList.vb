@@ -19,9 +19,9 @@ Public Class IllList
         ' Comparing with Nothing also matches empty text.
         If TextBox1.Text = Nothing Then MsgBox("لا تسطيع اضافة حقل فارغ") : Exit Sub
 
-        ' The new number is row count plus one, e.g. 5 illnesses give "6"; the Fill below updates
-        ' that count.
-        IllnesS_TABLETableAdapter.Insert(CStr(DataSet1.ILLNESS_TABLE.Rows.Count + 1), TextBox1.Text)
+        ' The new number is the highest one plus one, e.g. a highest of 5 gives "6"; the Fill below
+        ' updates the table.
+        IllnesS_TABLETableAdapter.Insert(CStr(DataSet1.ILLNESS_TABLE.Rows.Cast(Of DataRow).Select(Function(r) Val(r("ILL_NO"))).DefaultIfEmpty().Max() + 1), TextBox1.Text)
         Me.IllnesS_TABLETableAdapter.Fill(Me.DataSet1.ILLNESS_TABLE)
 
         ListBox1.Items.Clear()

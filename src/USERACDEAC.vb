@@ -35,7 +35,9 @@ Public Class USERACDEAC
     Private Sub تفعيلToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles تفعيلToolStripMenuItem.Click
 
         ' The list position doubles as the deAct row index. This holds only while refrsh fills
-        ' ListBox2 in table row order and the list stays unsorted.
+        ' ListBox2 in table row order and the list stays unsorted. The menu also opens by keyboard
+        ' with nothing selected.
+        If ListBox2.SelectedIndex = -1 Then Exit Sub
         CliniC_STUFF_TABLETableAdapter1.UpdateActiveById(1, CStr(deAct.Rows(ListBox2.SelectedIndex)("EM_NO")))
         refrsh()
     End Sub
@@ -51,6 +53,7 @@ Public Class USERACDEAC
 
     Private Sub تعطيلToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles تعطيلToolStripMenuItem.Click
         ' ListBox1 positions follow act row order in the same way.
+        If ListBox1.SelectedIndex = -1 Then Exit Sub
         CliniC_STUFF_TABLETableAdapter1.UpdateActiveById(0, CStr(act.Rows(ListBox1.SelectedIndex)("EM_NO")))
         refrsh()
     End Sub

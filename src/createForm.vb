@@ -14,10 +14,14 @@ Public Class createForm
                     Exit Sub
                 End If
 
-                healthNoTxt.Enabled = False
                 ' This local hides the field st, so this path leaves the field unchanged.
                 Dim st As SudentStuct
                 st = mainfrm.getStdata(Val(PNumberTxt.Text))
+                If st.HealthNo = 0 Then
+                    MsgBox("هذا المريض ليس لديه سجل في العيادة")
+                    Exit Sub
+                End If
+                healthNoTxt.Enabled = False
                 PNumberTxt.Enabled = False
 
                 Button2.Enabled = False

@@ -140,6 +140,10 @@ Public Class doctoremfrm
             txtEmHealthno.Focus()
             Return
         End If
+        If Not data.IsWorking Then
+            MsgBox("هذا الموظف لم يعد يعمل في الجامعة")
+            Return
+        End If
         With data
             Me.txtalleg.Text = .ALLERGIES
             Me.txtblood.Text = .blood_type

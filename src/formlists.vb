@@ -74,6 +74,8 @@ Public Class formlists
         ' The number is set before the dialog opens, so its Shown handler runs the lookup. A form
         ' shown and hidden first would be disabled by its own ShowDialog under Mono.
         createForm.ShowDialog(Me)
+        ' Disposed, so that the next issue opens a new dialog and not this student's locked one.
+        createForm.Dispose()
 
         ' Only the issued list is reloaded, and it is reloaded even if nothing was issued.
         ListBox1.Items.Clear()
@@ -90,6 +92,7 @@ Public Class formlists
         formretrival.Focus()
         formretrival.PNumberTxt.Focus()
         formretrival.ShowDialog(Me)
+        formretrival.Dispose()
 
         ' Only the returned list is reloaded after the dialog closes.
         ListBox2.Items.Clear()

@@ -14,8 +14,12 @@ Public Class formretrival
             e.KeyChar = ChrW(0)
         ElseIf Convert.ToInt16(e.KeyChar) = 13 Then
             If mainfrm.isStudent(Me.PNumberTxt.Text) Then
-                healthNoTxt.Enabled = False
                 st = mainfrm.getStdata(Val(PNumberTxt.Text))
+                If st.HealthNo = 0 Then
+                    MsgBox("هذا المريض ليس لديه سجل في العيادة")
+                    Exit Sub
+                End If
+                healthNoTxt.Enabled = False
                 PNumberTxt.Enabled = False
                 Button2.Enabled = False
                 NameTxt.Text = st.Name

@@ -18,8 +18,8 @@ Public Class itemList
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         If TextBox1.Text = Nothing Then MsgBox("لا تسطيع اضافة حقل فارغ") : Exit Sub
 
-        ' The new number is row count plus one, as the unit and item lists pass position plus one.
-        IteM_TABLETableAdapter.Insert(CStr(DataSet1.ITEM_TABLE.Rows.Count + 1), TextBox1.Text)
+        ' The new number is the highest one plus one.
+        IteM_TABLETableAdapter.Insert(CStr(DataSet1.ITEM_TABLE.Rows.Cast(Of DataRow).Select(Function(r) Val(r("ITEM_NO"))).DefaultIfEmpty().Max() + 1), TextBox1.Text)
         Me.IteM_TABLETableAdapter.Fill(Me.DataSet1.ITEM_TABLE)
 
         ListBox1.Items.Clear()

@@ -11,6 +11,7 @@ Public Class login
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Information, "خطأ")
             setting.ShowDialog(Me)
+            Exit Sub
         End Try
         ' Anything other than exactly one matching row, including none, counts as a failed
         ' attempt.

@@ -17,9 +17,9 @@ Public Class new_clinic_emp
     End Sub
 
     Private Sub new_clinic_emp_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        ' The health number is the clinic row count plus one, padded to 8 digits. For example, 41
-        ' rows give "00000042".
-        heathnotxt.Text = Format(CliniC_EMP_TABLETableAdapter1.GetData.Rows.Count + 1, "00000000")
+        ' The health number is the highest one in the clinic plus one, padded to 8 digits. For
+        ' example, a highest of 41 gives "00000042".
+        heathnotxt.Text = Format(CliniC_EMP_TABLETableAdapter1.GetData.Rows.Cast(Of DataRow).Select(Function(r) Val(r("HEALTH_NO"))).DefaultIfEmpty().Max() + 1, "00000000")
 
     End Sub
 

@@ -13,14 +13,16 @@ Public Class ph_entry_frm
             Exit Sub
         End If
         Try
-            ' The stored unit number is the list position plus one, so unit numbers must run 1, 2,
-            ' 3… in the order GetData returns them.
-            AvailablE_DRUGSTableAdapter1.Insert(Val(itnum.Text), Val(unitlst.SelectedIndex + 1), Val(qunttxt.Text), exdattxt.Text, Val(pricetxt.Text), Val(serailtxt.Text))
+            ' The list holds the units in the order GetData returns them, so the selected position
+            ' gives the unit's row.
+            UnitNo = UniT_TABLETableAdapter1.GetData().Rows(unitlst.SelectedIndex)("UNIT_NO")
+            AvailablE_DRUGSTableAdapter1.Insert(Val(itnum.Text), UnitNo, Val(qunttxt.Text), exdattxt.Text, Val(pricetxt.Text), Val(serailtxt.Text))
             ' The two inserts share no transaction; if this one throws, the stock row added above
             ' stays.
-            EntrY_PH_TABLETableAdapter1.Insert(Val(unitlst.SelectedIndex + 1), Val(qunttxt.Text), exdattxt.Text, Val(itnum.Text), distlst.Text, Val(pricetxt.Text), entdate.Text, Val(serailtxt.Text))
+            EntrY_PH_TABLETableAdapter1.Insert(UnitNo, Val(qunttxt.Text), exdattxt.Text, Val(itnum.Text), distlst.Text, Val(pricetxt.Text), entdate.Text, Val(serailtxt.Text))
         Catch ex As Exception
             MsgBox(ex.Message)
+            Exit Sub
         End Try
         MsgBox("تمت الاضافة بنجاح")
         Me.Close()

@@ -25,7 +25,7 @@ Public Class ph_out_dist
         Dim Qun As Integer
         Dim rowno As Integer
 
-        If quntxt.Text = Nothing Then
+        If Val(quntxt.Text) <= 0 Then
             MsgBox("ادخل الكمية التي تريد اتلافها")
             quntxt.Focus()
             Exit Sub
@@ -39,18 +39,18 @@ Public Class ph_out_dist
             listgrd.Focus()
             Exit Sub
         End If
-        ' The grid index doubles as the listTable index, which holds only while the grid shows
-        ' listTable rows in their stored order.
-        rowno = listgrd.SelectedRows(0).Index
+        ' The selected grid row's own table row gives the listTable index, also when the grid is
+        ' sorted by a column.
+        rowno = listTable.Rows.IndexOf(CType(listgrd.SelectedRows(0).DataBoundItem, DataRowView).Row)
         Qun = listTable.Rows(rowno)("الكمية")
-        keyNO = listTable.Rows(listgrd.SelectedRows(0).Index)("التسلسلي")
+        keyNO = listTable.Rows(rowno)("التسلسلي")
         If Qun < Val(quntxt.Text) Then
             MsgBox("هذه الكمية غير موجوادة")
             quntxt.Focus()
             Exit Sub
         End If
-        unidNO = UNIT_TABLETableAdapter.getdatabyname(listTable.Rows(listgrd.SelectedRows(0).Index)("الوحدة")).Rows(0)("UNIT_NO")
-        emno = ITEM_TABLETableAdapter.GetByName(listTable.Rows(listgrd.SelectedRows(0).Index)("المادة")).Rows(0)("ITEM_NO")
+        unidNO = UNIT_TABLETableAdapter.getdatabyname(listTable.Rows(rowno)("الوحدة")).Rows(0)("UNIT_NO")
+        emno = ITEM_TABLETableAdapter.GetByName(listTable.Rows(rowno)("المادة")).Rows(0)("ITEM_NO")
         ' Writing off the whole amount removes the stock row outright.
         If Qun = Val(quntxt.Text) Then
             Me.AvailablE_DRUGSTableAdapter1.DeleteQuery(keyNO)
@@ -81,8 +81,8 @@ Public Class ph_out_dist
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         listTable.Rows.Clear()
         listTable.Columns.Clear()
-        ' Sends list positions plus one; with nothing selected SelectedIndex is -1, so 0 is sent.
-        listTable = DataTable4TableAdapter.GetDataby(lstunit.SelectedIndex + 1, lstitem.SelectedIndex + 1)
+        ' Sends the numbers of the selected unit and item; with nothing selected, 0 is sent.
+        listTable = DataTable4TableAdapter.GetDataby(If(lstunit.SelectedIndex = -1, 0, lstunit.SelectedItem("UNIT_NO")), If(lstitem.SelectedIndex = -1, 0, lstitem.SelectedItem("ITEM_NO")))
         listgrd.DataSource = listTable
         listgrd.Refresh()
 

@@ -4,8 +4,8 @@ Public Class ph_out_em
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         listTable.Rows.Clear()
         listTable.Columns.Clear()
-        ' The position in each list plus one is passed as the unit and item number.
-        listTable = DataTable4TableAdapter1.GetDataby((lstunit.SelectedIndex + 1), (lstitem.SelectedIndex + 1))
+        ' The numbers of the selected unit and item are passed.
+        listTable = DataTable4TableAdapter1.GetDataby(If(lstunit.SelectedIndex = -1, 0, lstunit.SelectedItem("UNIT_NO")), If(lstitem.SelectedIndex = -1, 0, lstitem.SelectedItem("ITEM_NO")))
         listgrd.DataSource = listTable
         listgrd.Refresh()
     End Sub
@@ -26,19 +26,19 @@ Public Class ph_out_em
         ' while it is enabled no employee has been chosen yet.
         If TextBox1.Enabled = True Then
             MsgBox("ادخل رقم الموظف")
-        ElseIf quntxt.Text = Nothing Then
+        ElseIf Val(quntxt.Text) <= 0 Then
             MsgBox("ادخل الكمية التي تريد اتلافها")
             quntxt.Focus()
         ElseIf listgrd.SelectedRows.Count = 0 Or listgrd.SelectedRows.Count > 1 Then
             MsgBox("يجب تحديد سطر واحد")
             listgrd.Focus()
         Else
-            ' The grid row index is used as the listTable row index, so the grid must show rows in
-            ' table order.
-            deleteN = listgrd.SelectedRows(0).Index
+            ' The selected grid row's own table row gives the listTable index, also when the grid
+            ' is sorted by a column.
+            deleteN = listTable.Rows.IndexOf(CType(listgrd.SelectedRows(0).DataBoundItem, DataRowView).Row)
             newqun = listTable.Rows(deleteN).Item("الكمية")
             price = listTable.Rows(deleteN).Item("السعر")
-            delsn = listTable.Rows(listgrd.SelectedRows(0).Index).Item("التسلسلي")
+            delsn = listTable.Rows(deleteN).Item("التسلسلي")
 
             ' Asking for more than the row holds is refused; an equal amount removes the whole
             ' row.
@@ -47,8 +47,8 @@ Public Class ph_out_em
                 quntxt.Focus()
             Else
 
-                Unname = UNIT_TABLETableAdapter.getdatabyname(listTable.Rows(listgrd.SelectedRows(0).Index).Item("الوحدة")).Rows(0).Item("UNIT_NO")
-                itmno = ITEM_TABLETableAdapter.GetByName(listTable.Rows(listgrd.SelectedRows(0).Index).Item("المادة")).Rows(0).Item("ITEM_NO")
+                Unname = UNIT_TABLETableAdapter.getdatabyname(listTable.Rows(deleteN).Item("الوحدة")).Rows(0).Item("UNIT_NO")
+                itmno = ITEM_TABLETableAdapter.GetByName(listTable.Rows(deleteN).Item("المادة")).Rows(0).Item("ITEM_NO")
 
                 If newqun = Val(quntxt.Text) Then
                     AvailablE_DRUGSTableAdapter1.DeleteQuery(delsn)

@@ -88,7 +88,7 @@ Public Class ph_out_st
             MsgBox("ادخل رقم الطالب")
             Exit Sub
         End If
-        If quntxt.Text = Nothing Then
+        If Val(quntxt.Text) <= 0 Then
             MsgBox("ادخل الكمية التي تريد اتلافها")
             quntxt.Focus()
             Exit Sub
@@ -98,10 +98,11 @@ Public Class ph_out_st
             listgrd.Focus()
             Exit Sub
         End If
-        Dim tot_index As Integer = listgrd.SelectedRows.Item(0).Index
-        ' Stock is read from listTable at the selected grid row's index.
+        ' Stock is read from the selected grid row's own row in listTable, also when the grid is
+        ' sorted by a column.
+        Dim tot_index As Integer = listTable.Rows.IndexOf(CType(listgrd.SelectedRows.Item(0).DataBoundItem, DataRowView).Row)
         Dim tot_qun As Integer = listTable.Rows.Item(tot_index).Item("الكمية")
-        Dim sr As Double = listTable.Rows.Item(listgrd.SelectedRows.Item(0).Index).Item("التسلسلي")
+        Dim sr As Double = listTable.Rows.Item(tot_index).Item("التسلسلي")
         If tot_qun < Val(quntxt.Text) Then
             MsgBox("هذه الكمية غير موجوادة")
             quntxt.Focus()
@@ -110,10 +111,10 @@ Public Class ph_out_st
 
         Dim unit_no As Integer = 0
         ' Rows(0) throws if no unit or item matches the name in the row.
-        unit_no = UNIT_TABLETableAdapter.getdatabyname(listTable.Rows(listgrd.SelectedRows.Item(0).Index).Item("الوحدة")).Rows(0).Item("UNIT_NO")
+        unit_no = UNIT_TABLETableAdapter.getdatabyname(listTable.Rows(tot_index).Item("الوحدة")).Rows(0).Item("UNIT_NO")
 
         Dim itemNo As Integer = 0
-        itemNo = ITEM_TABLETableAdapter.GetByName(listTable.Rows(listgrd.SelectedRows.Item(0).Index).Item("المادة")).Rows(0).Item("ITEM_NO")
+        itemNo = ITEM_TABLETableAdapter.GetByName(listTable.Rows(tot_index).Item("المادة")).Rows(0).Item("ITEM_NO")
 
         ' Issuing the whole quantity deletes the stock row. Otherwise the row is replaced by one
         ' holding the remainder, with the same serial, expiry date and price. For example, 10 in
@@ -142,7 +143,7 @@ Public Class ph_out_st
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         listTable.Rows.Clear()
         listTable.Columns.Clear()
-        listTable = DataTable4TableAdapter1.GetDataby(lstunit.SelectedIndex + 1, lstitem.SelectedIndex + 1)
+        listTable = DataTable4TableAdapter1.GetDataby(If(lstunit.SelectedIndex = -1, 0, lstunit.SelectedItem("UNIT_NO")), If(lstitem.SelectedIndex = -1, 0, lstitem.SelectedItem("ITEM_NO")))
         listgrd.DataSource = listTable
         listgrd.Refresh()
     End Sub

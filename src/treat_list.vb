@@ -15,9 +15,9 @@ Public Class treat_list
         If TextBox1.Text = vbNullString Then
             MsgBox("لا تسطيع اضافة حقل فارغ")
         Else
-            ' The new T_NO is the row count in DataSet1 plus one, so 5 loaded rows give 6; the
-            ' Fill below refreshes that count for the next add.
-            TreatmenT_TABLETableAdapter.Insert(DataSet1.TREATMENT_TABLE.Rows.Count + 1, TextBox1.Text)
+            ' The new T_NO is the highest one in DataSet1 plus one, so a highest of 5 gives 6; the
+            ' Fill below refreshes the table for the next add.
+            TreatmenT_TABLETableAdapter.Insert(DataSet1.TREATMENT_TABLE.Rows.Cast(Of DataRow).Select(Function(r) Val(r("T_NO"))).DefaultIfEmpty().Max() + 1, TextBox1.Text)
             Me.TreatmenT_TABLETableAdapter.Fill(Me.DataSet1.TREATMENT_TABLE)
             ListBox1.Items.Clear()
             sometable = TreatmenT_TABLETableAdapter.GetData

@@ -11,11 +11,11 @@ Public Class unitfrm
     End Sub
 
     Private Sub TextBox1_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox1.KeyPress
-        ' Key 13 is Enter. The new number is the current row count plus one, so 3 units give 4; on
-        ' failure the message shows and the form stays open.
+        ' Key 13 is Enter. The new number is the highest one plus one, so a highest of 3 gives 4;
+        ' on failure the message shows and the form stays open.
         If Convert.ToInt16(e.KeyChar) = 13 Then
             Try
-                UniT_TABLETableAdapter1.Insert(UniT_TABLETableAdapter1.GetData.Rows.Count + 1, TextBox1.Text)
+                UniT_TABLETableAdapter1.Insert(UniT_TABLETableAdapter1.GetData.Rows.Cast(Of DataRow).Select(Function(r) Val(r("UNIT_NO"))).DefaultIfEmpty().Max() + 1, TextBox1.Text)
                 MsgBox("تم اضافة الوحدة بنجاح")
                 Me.Close()
             Catch ex As Exception

@@ -19,4 +19,15 @@ Module Db
             command.ExecuteNonQuery()
         End Using
     End Sub
+
+    ''' <summary>The highest number in column of table plus one, as the program numbers new rows.</summary>
+    Public Function NextNumber(ByVal table As String, ByVal column As String) As Integer
+        Use()
+        Using connection As New SqlConnection(Global.clinic_system.My.MySettings.Default.clinicDatabaseConnectionString),
+              command As New SqlCommand("SELECT MAX(CAST(" & column & " AS int)) FROM " & table, connection)
+            connection.Open()
+            Dim max As Object = command.ExecuteScalar()
+            Return If(IsDBNull(max), 0, CInt(max)) + 1
+        End Using
+    End Function
 End Module

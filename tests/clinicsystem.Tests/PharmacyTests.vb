@@ -24,16 +24,18 @@ Public Class PharmacyTests
     ''' <summary>Adds an item and a unit named name, numbered as the program numbers them, and a
     ''' stock row of them; returns the row's serial.</summary>
     Private Function Stock(ByVal name As String, ByVal quantity As Integer, ByVal price As Double) As String
-        Dim item As Integer = New ITEM_TABLETableAdapter().GetData().Rows.Count + 1
-        Dim unit As Integer = New UNIT_TABLETableAdapter().GetData().Rows.Count + 1
+        Dim item As Integer = Db.NextNumber("ITEM_TABLE", "ITEM_NO")
+        Dim unit As Integer = Db.NextNumber("UNIT_TABLE", "UNIT_NO")
         Db.Execute("INSERT INTO ITEM_TABLE VALUES (@p0, @p1)", item.ToString, name)
         Db.Execute("INSERT INTO UNIT_TABLE VALUES (@p0, @p1)", unit.ToString, name)
         Db.Execute("INSERT INTO AVAILABLE_DRUGS VALUES (@p0, @p1, @p2, @p3, @p4, @p5)", item.ToString, unit.ToString, quantity, New Date(2027, 6, 30), price, (9000 + item).ToString)
         Return (9000 + item).ToString
     End Function
 
-    ''' <summary>Selects the grid row of serial.</summary>
+    ''' <summary>Selects the grid row of serial, with the grid sorted so that it no longer stands
+    ''' at its table row's place.</summary>
     Private Sub Pick(ByVal grid As DataGridView, ByVal serial As String)
+        grid.Sort(grid.Columns("التسلسلي"), ComponentModel.ListSortDirection.Descending)
         grid.ClearSelection()
         grid.Rows.Cast(Of DataGridViewRow)().Single(Function(r) r.Cells("التسلسلي").Value.ToString.Trim = serial).Selected = True
     End Sub
@@ -42,24 +44,42 @@ Public Class PharmacyTests
         Return Read("SELECT QUANTITY FROM AVAILABLE_DRUGS WHERE ENTRY_SN = @p0", serial)
     End Function
 
+    ''' <summary>Fills f for item and the unit named unit.</summary>
+    Private Sub Fill(ByVal f As ph_entry_frm, ByVal item As Integer, ByVal unit As String)
+        f.itnum.Text = item.ToString
+        Ui.Press(f.itnum, ChrW(13))
+        f.unitlst.SelectedIndex = f.unitlst.Items.Cast(Of String)().ToList().FindIndex(Function(n) n.Trim = unit)
+        f.qunttxt.Text = "12"
+        f.pricetxt.Text = "3.5"
+        f.exdattxt.Value = New Date(2027, 5, 1)
+    End Sub
+
     <Fact>
     Public Sub EnterStockByItemNumber()
-        Dim item As Integer = New ITEM_TABLETableAdapter().GetData().Rows.Count + 1
-        Dim unit As Integer = New UNIT_TABLETableAdapter().GetData().Rows.Count + 1
+        Dim item As Integer = Db.NextNumber("ITEM_TABLE", "ITEM_NO")
+        ' A unit number left unused below it, as after a deleted unit.
+        Dim unit As Integer = Db.NextNumber("UNIT_TABLE", "UNIT_NO") + 1
         Db.Execute("INSERT INTO ITEM_TABLE VALUES (@p0, 'قطن طبي')", item.ToString)
         Db.Execute("INSERT INTO UNIT_TABLE VALUES (@p0, 'لفة')", unit.ToString)
         Dim serial As Integer = Val(New ENTRY_PH_TABLETableAdapter().getMax()) + 1
+        ' A save that the database refuses is not reported as done, and the screen stays open.
         Using f As New ph_entry_frm
             Ui.Run(Sub()
                        f.Show()
-                       f.itnum.Text = item.ToString
-                       Ui.Press(f.itnum, ChrW(13))
+                       Fill(f, item, "لفة")
+                       Global.clinic_system.My.MySettings.Default.clinicDatabaseConnectionString = "Data Source=127.0.0.1,1;Initial Catalog=clinicDatabase;User ID=sa;Password=clinic;Connect Timeout=1"
+                       f.Button1.PerformClick()
+                       Db.Use()
+                   End Sub)
+            Assert.DoesNotContain("تمت الاضافة بنجاح", Ui.Messages)
+            Assert.True(f.Visible)
+        End Using
+        Using f As New ph_entry_frm
+            Ui.Run(Sub()
+                       f.Show()
+                       Fill(f, item, "لفة")
                        Assert.Equal("قطن طبي", f.itnmtxt.Text)
                        Assert.Equal(serial, Val(f.serailtxt.Text))
-                       f.unitlst.SelectedIndex = f.unitlst.Items.Cast(Of String)().ToList().FindIndex(Function(n) n.Trim = "لفة")
-                       f.qunttxt.Text = "12"
-                       f.pricetxt.Text = "3.5"
-                       f.exdattxt.Value = New Date(2027, 5, 1)
                        f.Button1.PerformClick()
                    End Sub)
         End Using
@@ -72,11 +92,17 @@ Public Class PharmacyTests
 
     <Fact>
     Public Sub AddUnit()
-        Dim unit As Integer = New UNIT_TABLETableAdapter().GetData().Rows.Count + 1
+        ' A unit number left unused below the highest, as after a deleted unit.
+        Db.Execute("INSERT INTO UNIT_TABLE VALUES (@p0, 'كيس')", (Db.NextNumber("UNIT_TABLE", "UNIT_NO") + 1).ToString)
+        Dim unit As Integer = Db.NextNumber("UNIT_TABLE", "UNIT_NO")
         Using f As New ph_entry_frm
             Ui.Answer(Of unitfrm)(Sub(u)
                                       u.TextBox1.Text = "علبة"
-                                      u.BeginInvoke(Sub() Ui.Press(u.TextBox1, ChrW(13)))
+                                      u.BeginInvoke(Sub()
+                                                        Ui.Press(u.TextBox1, ChrW(13))
+                                                        ' A unit screen left open is closed, so that the test fails and does not hang.
+                                                        If u.Visible Then u.Close()
+                                                    End Sub)
                                   End Sub)
             Ui.Run(Sub()
                        f.Show()
@@ -84,14 +110,16 @@ Public Class PharmacyTests
                    End Sub)
             Assert.Equal({"تم اضافة الوحدة بنجاح"}, Ui.Messages)
             Assert.True(f.Enabled)
-            Assert.Equal("علبة", f.unitlst.Items(unit - 1).ToString.Trim)
+            Assert.Equal("علبة", f.unitlst.Items(f.unitlst.Items.Count - 1).ToString.Trim)
         End Using
         Assert.Equal("علبة", Read("SELECT UNIT_NAME FROM UNIT_TABLE WHERE UNIT_NO = @p0", unit.ToString).Rows(0)(0).ToString.Trim)
     End Sub
 
     <Fact>
     Public Sub AddAndPickItem()
-        Dim item As Integer = New ITEM_TABLETableAdapter().GetData().Rows.Count + 1
+        ' An item number left unused below the highest, as after a deleted item.
+        Db.Execute("INSERT INTO ITEM_TABLE VALUES (@p0, 'مرطب')", (Db.NextNumber("ITEM_TABLE", "ITEM_NO") + 1).ToString)
+        Dim item As Integer = Db.NextNumber("ITEM_TABLE", "ITEM_NO")
         Dim listed As New List(Of String)
         Using f As New ph_entry_frm
             Ui.Answer(Of itemList)(Sub(l)
@@ -131,6 +159,7 @@ Public Class PharmacyTests
     Public Sub DispenseToStudentPartThenWholeRow()
         Db.Execute("INSERT INTO COLLEGE_ST_TABLE (ST_NO, ST_NAME, ISPAID) VALUES ('6601', 'طالب الصيدلية', 1)")
         Db.Execute("INSERT INTO CLINIC_STUDENT_TABLE (ST_NO, HEALTH_NO, BLOOD_GROUP) VALUES ('6601', '6602', 'A+')")
+        Stock("ضماد", 10, 1)
         Dim serial As String = Stock("مرهم", 10, 2.5)
         Using f As New ph_out_st
             Ui.Run(Sub()
@@ -138,10 +167,13 @@ Public Class PharmacyTests
                        f.TextBox1.Text = "6601"
                        Ui.Press(f.TextBox1, ChrW(13))
                        Pick(f.listgrd, serial)
+                       f.quntxt.Text = "0"
+                       f.btnout.PerformClick()
                        f.quntxt.Text = "4"
                        f.btnout.PerformClick()
                    End Sub)
-            Assert.Equal({"6602", "تم العملية بنجاح"}, {f.TextBox3.Text, Ui.Messages.Single()})
+            Assert.Equal("6602", f.TextBox3.Text)
+            Assert.Equal({"ادخل الكمية التي تريد اتلافها", "تم العملية بنجاح"}, Ui.Messages)
             Assert.Equal(6, Quantity(serial).Rows(0)(0))
             Ui.Run(Sub()
                        Pick(f.listgrd, serial)
@@ -181,6 +213,7 @@ Public Class PharmacyTests
     Public Sub DispenseToEmployeeShowsShare()
         Db.Execute("INSERT INTO COLLEGE_EMP_TABLE VALUES ('6621', 'موظف الصيدلية', 1)")
         Db.Execute("INSERT INTO CLINIC_EMP_TABLE (EM_NO, HEALTH_NO, BLOOD_GROUB, PERCENTAGE) VALUES ('6621', '6622', 'B+', 0.25)")
+        Stock("حقنة", 5, 1)
         Dim serial As String = Stock("اقراص", 5, 8)
         Using f As New ph_out_em
             Ui.Run(Sub()
@@ -188,36 +221,44 @@ Public Class PharmacyTests
                        f.TextBox1.Text = "6621"
                        Ui.Press(f.TextBox1, ChrW(13))
                        Pick(f.listgrd, serial)
+                       f.quntxt.Text = "-3"
+                       f.btnout.PerformClick()
                        f.quntxt.Text = "3"
                        f.btnout.PerformClick()
                    End Sub)
         End Using
-        Assert.Equal(" تمت العملية بنجاح ،يتوجدب على الموظف دفع 18", Ui.Messages.Single())
+        Assert.Equal({"ادخل الكمية التي تريد اتلافها", " تمت العملية بنجاح ،يتوجدب على الموظف دفع 18"}, Ui.Messages)
         Assert.Equal(2, Quantity(serial).Rows(0)(0))
         Assert.Equal(3, Read("SELECT QUANTITY FROM OUTGOING_EMP_PH_TABLE WHERE HEALTH_NO = '6622' AND ENTRY_SN = @p0", serial).Rows(0)(0))
     End Sub
 
     <Fact>
     Public Sub WriteOffMoreThanStockIsRefused()
+        Stock("شاش", 5, 1)
         Dim serial As String = Stock("محلول", 5, 4)
         Using f As New ph_out_dist
             Ui.Run(Sub()
                        f.Show()
                        Pick(f.listgrd, serial)
                        f.RESONTXT.Text = "انتهت صلاحيته"
+                       f.quntxt.Text = "-2"
+                       f.distbtn.PerformClick()
                        f.quntxt.Text = "6"
                        f.distbtn.PerformClick()
                        f.quntxt.Text = "5"
                        f.distbtn.PerformClick()
                    End Sub)
         End Using
-        Assert.Equal({"هذه الكمية غير موجوادة", "تم الاتلاف بنجاح"}, Ui.Messages)
+        Assert.Equal({"ادخل الكمية التي تريد اتلافها", "هذه الكمية غير موجوادة", "تم الاتلاف بنجاح"}, Ui.Messages)
         Assert.Equal(0, Quantity(serial).Rows.Count)
         Assert.Equal({"5", "انتهت صلاحيته"}, Read("SELECT QUANTITY, DISTRUCT_RESON FROM DISTRUCT_PH_TABLE WHERE ENTRY_SN = @p0", serial).Rows(0).ItemArray.Select(Function(v) v.ToString))
     End Sub
 
     <Fact>
     Public Sub SearchShowsOnlyTheUnitAndItem()
+        ' Numbers left unused below them, as after a deleted unit and item.
+        Db.Execute("INSERT INTO UNIT_TABLE VALUES (@p0, 'كرتون')", (Db.NextNumber("UNIT_TABLE", "UNIT_NO") + 1).ToString)
+        Db.Execute("INSERT INTO ITEM_TABLE VALUES (@p0, 'كرتون')", (Db.NextNumber("ITEM_TABLE", "ITEM_NO") + 1).ToString)
         Dim serial As String = Stock("قطرة", 7, 1)
         Stock("لصقة", 3, 1)
         Using f As New ph_out_dist

@@ -45,19 +45,23 @@ Public Class StudentsAndEmployeesTests
     End Sub
 
     <Fact>
-    Public Sub UnpaidStudentGetsNoForm()
+    Public Sub UnpaidStudentOrStudentWithoutFileGetsNoForm()
         Student("4102", "طالب لم يدفع", 0, "4102")
-        Using f As New createForm
-            Ui.Run(Sub()
-                       f.Show()
-                       f.PNumberTxt.Text = "4102"
-                       Enter(f.PNumberTxt)
-                       f.formNo.Text = "72"
-                       f.Button1.PerformClick()
-                   End Sub)
-            Assert.Equal({"هذا الطالب لم يدفع لهذا الفصل", "يرجى الدخال رقم المريض"}, Ui.Messages)
-            Assert.Empty(Forms("4102", 1))
-        End Using
+        Student("4108", "طالب بلا ملف", 1)
+        For Each c In {({"4102", "هذا الطالب لم يدفع لهذا الفصل"}), ({"4108", "هذا المريض ليس لديه سجل في العيادة"})}
+            Using f As New createForm
+                Ui.Run(Sub()
+                           f.Show()
+                           f.PNumberTxt.Text = c(0)
+                           Enter(f.PNumberTxt)
+                           f.formNo.Text = "72"
+                           f.Button1.PerformClick()
+                       End Sub)
+                Assert.Equal({c(1), "يرجى الدخال رقم المريض"}, Ui.Messages)
+            End Using
+        Next
+        Assert.Empty(Forms("4102", 1))
+        Assert.Empty(Forms("0", 1))
     End Sub
 
     <Fact>
@@ -125,11 +129,22 @@ Public Class StudentsAndEmployeesTests
             Assert.Equal(2, f.ListBox2.Items.Count)
             Assert.Equal({"تم ارجاع النموذج بنجاح"}, Ui.Messages)
         End Using
+        ' The issue and return screens opened next from the main menu are new, not this student's.
+        Dim forms = Global.clinic_system.My.MyProject.Forms
+        Using main As New mainfrm
+            main.createFormToolStripMenuItem.PerformClick()
+            main.formretrivalToolStripMenuItem.PerformClick()
+        End Using
+        Assert.True(forms.createForm.PNumberTxt.Enabled)
+        Assert.True(forms.formretrival.PNumberTxt.Enabled)
     End Sub
 
     <Fact>
     Public Sub RegisterAnEmployeeFoundByName()
         Db.Execute("INSERT INTO COLLEGE_EMP_TABLE VALUES ('4201', 'نبيل يوسف', 1)")
+        ' A health number left unused below the highest, as after a deleted record.
+        Db.Execute("INSERT INTO CLINIC_EMP_TABLE VALUES ('4204', @p0, 'O+', '', '', 0.5)", (Db.NextNumber("CLINIC_EMP_TABLE", "HEALTH_NO") + 1).ToString)
+        Dim health As Integer = Db.NextNumber("CLINIC_EMP_TABLE", "HEALTH_NO")
         Using f As New new_clinic_emp
             Ui.Answer(Of EmployeeSearch)(Sub(s)
                                              s.TextBox1.Text = "نبيل يوسف"
@@ -143,7 +158,7 @@ Public Class StudentsAndEmployeesTests
                        f.Button2.PerformClick()
                    End Sub)
             Assert.Equal({"تم اضافة الموظف الى العيادة بنجاح"}, Ui.Messages)
-            Assert.Equal(1, Clinic("4201"))
+            Assert.Equal(health.ToString, New DataSet2TableAdapters.CLINIC_EMP_TABLETableAdapter().numbersearch("4201")(0).HEALTH_NO.Trim)
         End Using
     End Sub
 

@@ -94,10 +94,12 @@ Public Class VisitsTests
                            f.txtEmno.Text = number
                            Ui.Press(f.txtEmno, ChrW(13))
                        Next
-                       f.txtEmHealthno.Text = "5999"
-                       Ui.Press(f.txtEmHealthno, ChrW(13))
+                       For Each health As String In {"5999", "5204"}
+                           f.txtEmHealthno.Text = health
+                           Ui.Press(f.txtEmHealthno, ChrW(13))
+                       Next
                    End Sub)
-            Assert.Equal({"هذا الهذا الرقم سجل في الجامعة", "هذا الموظف ليس له سجل بالعيادة", "هذا الموظف لم يعد يعمل في الجامعة", "هذا الرقم غير موجود في العيادة"}, Ui.Messages)
+            Assert.Equal({"هذا الهذا الرقم سجل في الجامعة", "هذا الموظف ليس له سجل بالعيادة", "هذا الموظف لم يعد يعمل في الجامعة", "هذا الرقم غير موجود في العيادة", "هذا الموظف لم يعد يعمل في الجامعة"}, Ui.Messages)
             Assert.True(f.txtEmno.Enabled)
             Assert.False(f.gpxvisate.Enabled Or f.gpxvaction.Enabled)
         End Using
@@ -105,9 +107,8 @@ Public Class VisitsTests
 
     <Fact>
     Public Sub MedicineListShowsTheStock()
-        ' Items and units are numbered as the program numbers them, row count + 1.
-        Dim item As Integer = New clinic_system.DataSet2TableAdapters.ITEM_TABLETableAdapter().GetData().Rows.Count + 1
-        Dim unit As Integer = New clinic_system.DataSet2TableAdapters.UNIT_TABLETableAdapter().GetData().Rows.Count + 1
+        Dim item As Integer = Db.NextNumber("ITEM_TABLE", "ITEM_NO")
+        Dim unit As Integer = Db.NextNumber("UNIT_TABLE", "UNIT_NO")
         Db.Execute("INSERT INTO ITEM_TABLE VALUES (@p0, 'دواء الحلق')", item.ToString)
         Db.Execute("INSERT INTO UNIT_TABLE VALUES (@p0, 'زجاجة')", unit.ToString)
         Db.Execute("INSERT INTO AVAILABLE_DRUGS VALUES (@p0, @p1, 30, @p2, 2.5, '5101')", item.ToString, unit.ToString, New Date(2027, 1, 31))
@@ -124,7 +125,7 @@ Public Class VisitsTests
         Db.Execute("INSERT INTO ILLNESS_TABLE VALUES ('952', 'زكام')")
         Using l As New IllList
             l.Show()
-            Dim number As Integer = l.ListBox1.Items.Count + 1
+            Dim number As Integer = Db.NextNumber("ILLNESS_TABLE", "ILL_NO")
             l.TextBox1.Text = "حمى القش"
             l.Button1.PerformClick()
             Assert.Contains("زكام", l.ListBox1.Items.Cast(Of String)())
@@ -140,6 +141,7 @@ Public Class VisitsTests
         Db.Execute("INSERT INTO TREATMENT_TABLE VALUES ('962', 'راحة')")
         Using t As New treat_list
             Dim count As Integer
+            Dim number As Integer = Db.NextNumber("TREATMENT_TABLE", "T_NO")
             Ui.Run(Sub()
                        t.Show()
                        count = t.ListBox1.Items.Count
@@ -152,7 +154,7 @@ Public Class VisitsTests
             t.TextBox1.Text = "كمادات"
             Assert.Equal({"كمادات باردة"}, t.ListBox1.Items.Cast(Of String)())
             t.ListBox1.SelectedIndex = 0
-            Assert.Equal(count + 1, t.getnumber())
+            Assert.Equal(number, t.getnumber())
         End Using
     End Sub
 End Class
