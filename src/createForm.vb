@@ -50,6 +50,8 @@ Public Class createForm
                 MsgBox("لا يوجد لهذا المريض سجل طبي ")
                 healthNoTxt.Text = ""
 
+            ElseIf Not st.IsPaid Then
+                MsgBox("هذا الطالب لم يدفع لهذا الفصل")
             Else
                 NameTxt.Text = st.Name
                 healthNoTxt.Text = st.HealthNo.ToString
@@ -87,6 +89,10 @@ Public Class createForm
             st = mainfrm.getStdata(appvar.student_number)
             If st.HealthNo = 0 Then
                 MsgBox("هذا المريض ليس لديه سجل في العيادة")
+                Exit Sub
+            End If
+            If Not st.IsPaid Then
+                MsgBox("هذا الطالب لم يدفع لهذا الفصل")
                 Exit Sub
             End If
             NameTxt.Text = st.Name

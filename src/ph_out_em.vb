@@ -104,6 +104,8 @@ Public Class ph_out_em
         ElseIf emdata.IsWorking = False Then
             MsgBox("الموظف لم يعد على رأس عمله")
 
+        ElseIf emdata.HealthNo = "" Then
+            MsgBox("هذا الموظف ليس له سجل بالعيادة")
         Else
             TextBox3.Enabled = False
             TextBox1.Enabled = False

@@ -212,14 +212,17 @@ Public Class PharmacyTests
     <Fact>
     Public Sub DispenseToEmployeeShowsShare()
         Db.Execute("INSERT INTO COLLEGE_EMP_TABLE VALUES ('6621', 'موظف الصيدلية', 1)")
+        Db.Execute("INSERT INTO COLLEGE_EMP_TABLE VALUES ('6623', 'موظف بلا ملف', 1)")
         Db.Execute("INSERT INTO CLINIC_EMP_TABLE (EM_NO, HEALTH_NO, BLOOD_GROUB, PERCENTAGE) VALUES ('6621', '6622', 'B+', 0.25)")
         Stock("حقنة", 5, 1)
         Dim serial As String = Stock("اقراص", 5, 8)
         Using f As New ph_out_em
             Ui.Run(Sub()
                        f.Show()
-                       f.TextBox1.Text = "6621"
-                       Ui.Press(f.TextBox1, ChrW(13))
+                       For Each number As String In {"6623", "6621"}
+                           f.TextBox1.Text = number
+                           Ui.Press(f.TextBox1, ChrW(13))
+                       Next
                        Pick(f.listgrd, serial)
                        f.quntxt.Text = "-3"
                        f.btnout.PerformClick()
@@ -227,7 +230,7 @@ Public Class PharmacyTests
                        f.btnout.PerformClick()
                    End Sub)
         End Using
-        Assert.Equal({"ادخل الكمية التي تريد اتلافها", " تمت العملية بنجاح ،يتوجدب على الموظف دفع 18"}, Ui.Messages)
+        Assert.Equal({"هذا الموظف ليس له سجل بالعيادة", "ادخل الكمية التي تريد اتلافها", " تمت العملية بنجاح ،يتوجدب على الموظف دفع 18"}, Ui.Messages)
         Assert.Equal(2, Quantity(serial).Rows(0)(0))
         Assert.Equal(3, Read("SELECT QUANTITY FROM OUTGOING_EMP_PH_TABLE WHERE HEALTH_NO = '6622' AND ENTRY_SN = @p0", serial).Rows(0)(0))
     End Sub

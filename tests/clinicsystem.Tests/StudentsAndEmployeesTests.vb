@@ -48,12 +48,14 @@ Public Class StudentsAndEmployeesTests
     Public Sub UnpaidStudentOrStudentWithoutFileGetsNoForm()
         Student("4102", "طالب لم يدفع", 0, "4102")
         Student("4108", "طالب بلا ملف", 1)
-        For Each c In {({"4102", "هذا الطالب لم يدفع لهذا الفصل"}), ({"4108", "هذا المريض ليس لديه سجل في العيادة"})}
+        ' By university number, and the unpaid one also by health number.
+        For Each c In {({"4102", "هذا الطالب لم يدفع لهذا الفصل", ""}), ({"4108", "هذا المريض ليس لديه سجل في العيادة", ""}), ({"4102", "هذا الطالب لم يدفع لهذا الفصل", "health"})}
             Using f As New createForm
+                Dim box As TextBox = If(c(2) = "", f.PNumberTxt, f.healthNoTxt)
                 Ui.Run(Sub()
                            f.Show()
-                           f.PNumberTxt.Text = c(0)
-                           Enter(f.PNumberTxt)
+                           box.Text = c(0)
+                           Enter(box)
                            f.formNo.Text = "72"
                            f.Button1.PerformClick()
                        End Sub)
