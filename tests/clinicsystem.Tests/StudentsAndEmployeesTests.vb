@@ -49,9 +49,9 @@ Public Class StudentsAndEmployeesTests
         Student("4102", "طالب لم يدفع", 0, "4102")
         Student("4108", "طالب بلا ملف", 1)
         ' By university number, and the unpaid one also by health number.
-        For Each c In {({"4102", "هذا الطالب لم يدفع لهذا الفصل", ""}), ({"4108", "هذا المريض ليس لديه سجل في العيادة", ""}), ({"4102", "هذا الطالب لم يدفع لهذا الفصل", "health"})}
+        For Each c In {({"4102", "هذا الطالب لم يدفع لهذا الفصل", "number"}), ({"4108", "هذا المريض ليس لديه سجل في العيادة", "number"}), ({"4102", "هذا الطالب لم يدفع لهذا الفصل", "health"})}
             Using f As New createForm
-                Dim box As TextBox = If(c(2) = "", f.PNumberTxt, f.healthNoTxt)
+                Dim box As TextBox = If(c(2) = "number", f.PNumberTxt, f.healthNoTxt)
                 Ui.Run(Sub()
                            f.Show()
                            box.Text = c(0)
