@@ -1,6 +1,6 @@
 Public Class createForm
 
-    Private Sub TextBox1_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles PNumberTxt.KeyPress, NameTxt.KeyPress
+    Private Sub PNumberTxt_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles PNumberTxt.KeyPress, NameTxt.KeyPress
         ' Codes below 14, such as Backspace and Enter, pass through with the digits. Any other key
         ' becomes Chr(0) and is dropped.
         If (Convert.ToInt16(e.KeyChar) < 48 Or Convert.ToInt16(e.KeyChar) > 57) And Convert.ToInt16(e.KeyChar) >= 14 Then
@@ -105,7 +105,7 @@ Public Class createForm
         End If
     End Sub
 
-    Private Sub TextBox1_KeyPress_1(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles formNo.KeyPress
+    Private Sub formNo_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles formNo.KeyPress
         If (Convert.ToInt16(e.KeyChar) < 48 Or Convert.ToInt16(e.KeyChar) > 57) And Convert.ToInt16(e.KeyChar) >= 14 Then
             e.KeyChar = Chr(0)
         Else
@@ -119,7 +119,7 @@ Public Class createForm
             ' When the caller has already filled the university number, Enter on the box runs
             ' the same lookup as typing it. It is handed to the box itself: under Mono, SendKeys
             ' types into the window that was active before this one.
-            TextBox1_KeyPress(PNumberTxt, New KeyPressEventArgs(ChrW(13)))
+            PNumberTxt_KeyPress(PNumberTxt, New KeyPressEventArgs(ChrW(13)))
         End If
     End Sub
 End Class

@@ -8,7 +8,7 @@ Public Class doctoremfrm
         Me.txtEmno.Focus()
     End Sub
 
-    Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btndvsearch.Click
+    Private Sub btndvsearch_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btndvsearch.Click
         'select employee number from button search
         'make information set 
         Dim search As New EmployeeSearch

@@ -1,6 +1,6 @@
 Public Class new_clinic_emp
 
-    Private Sub TextBox7_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles pertxt.KeyPress
+    Private Sub pertxt_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles pertxt.KeyPress
         ' Keys.Enter is 13, so Enter moves focus to the next field.
         If Convert.ToInt16(e.KeyChar) = Keys.Enter Then
             SendKeys.Send("{tab}")
@@ -27,7 +27,7 @@ Public Class new_clinic_emp
         Me.Close()
     End Sub
 
-    Private Sub TextBox1_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles emnumbertxt.KeyPress
+    Private Sub emnumbertxt_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles emnumbertxt.KeyPress
         If Convert.ToInt16(e.KeyChar) = Keys.Enter Then
             If mainfrm.isEmployee(emnumbertxt.Text) = True Then
                 Dim nt As DataTable = CollegE_EMP_TABLETableAdapter1.NumberSearch(Val(emnumbertxt.Text))
@@ -84,7 +84,7 @@ Public Class new_clinic_emp
 
     End Sub
 
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles adsearchbtn.Click
+    Private Sub adsearchbtn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles adsearchbtn.Click
         EmployeeSearch.ShowDialog(Me)
         Try
             emnametxt.Text = EmployeeSearch.getname

@@ -52,7 +52,7 @@ Public Class ph_entry_frm
         End Try
     End Sub
 
-    Private Sub TextBox6_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles itnum.KeyPress
+    Private Sub itnum_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles itnum.KeyPress
         ' Codes below 14 (backspace, Enter) and digits 48–57 pass; any other key becomes Chr(0)
         ' and is dropped.
         If (Convert.ToInt16(e.KeyChar) < 48 Or Convert.ToInt16(e.KeyChar) > 57) And Convert.ToInt16(e.KeyChar) >= 14 Then

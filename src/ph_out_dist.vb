@@ -9,7 +9,7 @@ Public Class ph_out_dist
         listgrd.DataSource = listTable
         listgrd.Refresh()
     End Sub
-    Private Sub closebtn_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles closebtn.Click
+    Private Sub closebtn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles closebtn.Click
         Me.Close()
 
     End Sub

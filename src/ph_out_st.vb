@@ -83,7 +83,7 @@ Public Class ph_out_st
     End Sub
 
 
-    Private Sub btnout_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnout.Click
+    Private Sub btnout_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnout.Click
         If TextBox1.Enabled = True Then
             MsgBox("ادخل رقم الطالب")
             Exit Sub
