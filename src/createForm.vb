@@ -5,7 +5,7 @@ Public Class createForm
         ' becomes Chr(0) and is dropped.
         If (Convert.ToInt16(e.KeyChar) < 48 Or Convert.ToInt16(e.KeyChar) > 57) And Convert.ToInt16(e.KeyChar) >= 14 Then
             e.KeyChar = Chr(0)
-        ElseIf Convert.ToInt16(e.KeyChar) = 13 Then
+        ElseIf Convert.ToInt16(e.KeyChar) = Keys.Enter Then
             If mainfrm.isStudent(PNumberTxt.Text) Then
 
                 'checking if he paid
@@ -39,7 +39,7 @@ Public Class createForm
     Private Sub healthNoTxt_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles healthNoTxt.KeyPress
         If (Convert.ToInt16(e.KeyChar) < 48 Or Convert.ToInt16(e.KeyChar) > 57) And Convert.ToInt16(e.KeyChar) >= 14 Then
             e.KeyChar = Chr(0)
-        ElseIf Convert.ToInt16(e.KeyChar) <> 13 Then
+        ElseIf Convert.ToInt16(e.KeyChar) <> Keys.Enter Then
             Exit Sub
         Else
 
@@ -119,7 +119,7 @@ Public Class createForm
             ' When the caller has already filled the university number, Enter on the box runs
             ' the same lookup as typing it. It is handed to the box itself: under Mono, SendKeys
             ' types into the window that was active before this one.
-            PNumberTxt_KeyPress(PNumberTxt, New KeyPressEventArgs(ChrW(13)))
+            PNumberTxt_KeyPress(PNumberTxt, New KeyPressEventArgs(ControlChars.Cr))
         End If
     End Sub
 End Class

@@ -84,7 +84,7 @@ Public Class doctoremfrm
             e.KeyChar = ChrW(0)
         End If
         ' The lookup runs only on Enter. Ordinary digit keys return here after being let through.
-        If (Convert.ToInt16(e.KeyChar) <> 13) Then
+        If (Convert.ToInt16(e.KeyChar) <> Keys.Enter) Then
             Return
         End If
         If Not mainfrm.isEmployee(txtEmno.Text) Then
@@ -126,7 +126,7 @@ Public Class doctoremfrm
 
             e.KeyChar = ChrW(0)
         End If
-        If (Convert.ToInt16(e.KeyChar) <> 13) Then
+        If (Convert.ToInt16(e.KeyChar) <> Keys.Enter) Then
             Return
         End If
 

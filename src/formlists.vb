@@ -9,7 +9,7 @@ Public Class formlists
         ' any other key is replaced with a null char so it is not typed.
         If (System.Convert.ToInt16(e.KeyChar) < 48 Or System.Convert.ToInt16(e.KeyChar) > 57) And (System.Convert.ToInt16(e.KeyChar) >= 14) Then
             e.KeyChar = ChrW(0)
-        ElseIf (System.Convert.ToInt16(e.KeyChar) = 13) Then
+        ElseIf (System.Convert.ToInt16(e.KeyChar) = Keys.Enter) Then
             If (mainfrm.isStudent(stnumbertxt.Text)) Then
                 Dim a As SudentStuct = mainfrm.getStdata(Val(stnumbertxt.Text))
                 ' A health number of 0 means the student is not registered with the clinic.
@@ -107,7 +107,7 @@ Public Class formlists
 
         If (System.Convert.ToInt16(e.KeyChar) < 48 Or System.Convert.ToInt16(e.KeyChar) > 57) And (System.Convert.ToInt16(e.KeyChar) >= 14) Then
             e.KeyChar = ChrW(0)
-        ElseIf (System.Convert.ToInt16(e.KeyChar) = 13) Then
+        ElseIf (System.Convert.ToInt16(e.KeyChar) = Keys.Enter) Then
             Dim a As SudentStuct = mainfrm.getStdataBYHealth(Val(sthealthtxt.Text))
             ' A student number of 0 means the health number was not found.
             If a.number = 0 Then

@@ -12,7 +12,7 @@ Public Class formretrival
         ' any other non-digit is blanked.
         If (Convert.ToInt16(e.KeyChar) < 48 Or Convert.ToInt16(e.KeyChar) > 57) And Convert.ToInt16(e.KeyChar) >= 14 Then
             e.KeyChar = ChrW(0)
-        ElseIf Convert.ToInt16(e.KeyChar) = 13 Then
+        ElseIf Convert.ToInt16(e.KeyChar) = Keys.Enter Then
             If mainfrm.isStudent(Me.PNumberTxt.Text) Then
                 st = mainfrm.getStdata(Val(PNumberTxt.Text))
                 If st.HealthNo = 0 Then
@@ -38,7 +38,7 @@ Public Class formretrival
             e.KeyChar = ChrW(0)
             Exit Sub
         End If
-        If Not Convert.ToInt16(e.KeyChar) = 13 Then Exit Sub
+        If Not Convert.ToInt16(e.KeyChar) = Keys.Enter Then Exit Sub
 
         st = mainfrm.getStdataBYHealth(CInt(Val(healthNoTxt.Text)))
 
@@ -66,7 +66,7 @@ Public Class formretrival
             ' Enter is handed to PNumberTxt only when the caller filled it before showing, so the
             ' KeyPress lookup runs on its own (under Mono, SendKeys types into the window that was
             ' active before this one).
-            PNumberTxt_KeyPress(PNumberTxt, New KeyPressEventArgs(ChrW(13)))
+            PNumberTxt_KeyPress(PNumberTxt, New KeyPressEventArgs(ControlChars.Cr))
         End If
     End Sub
 

@@ -53,7 +53,7 @@ Public Class login
     End Sub
 
     Private Sub UsernameTextBox_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles UsernameTextBox.KeyPress
-        If Convert.ToInt16(e.KeyChar) = 13 Then
+        If Convert.ToInt16(e.KeyChar) = Keys.Enter Then
             ' Setting the key to zero swallows Enter so it only moves the focus.
             e.KeyChar = Convert.ToChar(0)
             PasswordTextBox.Focus()
@@ -61,7 +61,7 @@ Public Class login
     End Sub
 
     Private Sub PasswordTextBox_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles PasswordTextBox.KeyPress
-        If Convert.ToInt16(e.KeyChar) = 13 Then
+        If Convert.ToInt16(e.KeyChar) = Keys.Enter Then
             e.KeyChar = Convert.ToChar(0)
             OK_Click(Me, e)
         End If

@@ -59,7 +59,7 @@ Public Class ph_entry_frm
             e.KeyChar = Chr(0)
         Else
             ' Enter (13) looks the typed number up in the item table.
-            If Convert.ToInt16(e.KeyChar) = 13 Then
+            If Convert.ToInt16(e.KeyChar) = Keys.Enter Then
                 Dim item_name_query As DataTable = IteM_TABLETableAdapter1.getbyNumber(Val(itnum.Text))
                 If item_name_query.Rows.Count = 0 Then
                     MsgBox("لا يوجد في الصيدلية هذه المادة")

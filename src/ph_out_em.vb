@@ -97,7 +97,7 @@ Public Class ph_out_em
             e.KeyChar = Nothing
         End If
         ' The lookup runs only on Enter.
-        If Convert.ToInt16(e.KeyChar) <> 13 Then Exit Sub
+        If Convert.ToInt16(e.KeyChar) <> Keys.Enter Then Exit Sub
         emdata = mainfrm.getEmdata(Val(TextBox1.Text))
         If emdata.Name = "" Then
             MsgBox("الرقم الذي ادخلته خطأ")
@@ -120,7 +120,7 @@ Public Class ph_out_em
         If (Convert.ToInt16(e.KeyChar) < 48 Or Convert.ToInt16(e.KeyChar) > 57) And Convert.ToInt16(e.KeyChar) >= 14 Then
             e.KeyChar = Nothing
         End If
-        If Convert.ToInt16(e.KeyChar) <> 13 Then Exit Sub
+        If Convert.ToInt16(e.KeyChar) <> Keys.Enter Then Exit Sub
         emdata = mainfrm.getEmdataByhealthNo(Val(TextBox3.Text))
         If emdata.Name = "" Then
             MsgBox("هذا الرقم غير موجود بالعيادة")

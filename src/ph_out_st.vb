@@ -23,7 +23,7 @@ Public Class ph_out_st
         If (Convert.ToInt16(e.KeyChar) < 48 Or Convert.ToInt16(e.KeyChar) > 57) And Convert.ToInt16(e.KeyChar) >= 14 Then
             e.KeyChar = Chr(0)
         End If
-        If Convert.ToInt16(e.KeyChar) <> 13 Then
+        If Convert.ToInt16(e.KeyChar) <> Keys.Enter Then
         Else
             ' The lookup runs only on Enter. A HealthNo of 0 means the student has no clinic file.
             If mainfrm.isStudent(TextBox1.Text) = False Then
@@ -55,7 +55,7 @@ Public Class ph_out_st
         If (Convert.ToInt16(e.KeyChar) < 48 Or Convert.ToInt16(e.KeyChar) > 57) And Convert.ToInt16(e.KeyChar) >= 14 Then
             e.KeyChar = Chr(0)
         End If
-        If Convert.ToInt16(e.KeyChar) <> 13 Then
+        If Convert.ToInt16(e.KeyChar) <> Keys.Enter Then
         Else
             If mainfrm.IsStInClinicByhealth(TextBox3.Text) = False Then
                 MsgBox("لا يوجد لهذا الطالب ملف بالعيادة")

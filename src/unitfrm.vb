@@ -13,7 +13,7 @@ Public Class unitfrm
     Private Sub TextBox1_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox1.KeyPress
         ' Key 13 is Enter. The new number is the highest one plus one, so a highest of 3 gives 4;
         ' on failure the message shows and the form stays open.
-        If Convert.ToInt16(e.KeyChar) = 13 Then
+        If Convert.ToInt16(e.KeyChar) = Keys.Enter Then
             Try
                 UniT_TABLETableAdapter1.Insert(UniT_TABLETableAdapter1.GetData.Rows.Cast(Of DataRow).Select(Function(r) Val(r("UNIT_NO"))).DefaultIfEmpty().Max() + 1, TextBox1.Text)
                 MsgBox("تم اضافة الوحدة بنجاح")

@@ -47,7 +47,7 @@ Public Class PharmacyTests
     ''' <summary>Fills f for item and the unit named unit.</summary>
     Private Sub Fill(ByVal f As ph_entry_frm, ByVal item As Integer, ByVal unit As String)
         f.itnum.Text = item.ToString
-        Ui.Press(f.itnum, ChrW(13))
+        Ui.Press(f.itnum, ControlChars.Cr)
         f.unitlst.SelectedIndex = f.unitlst.Items.Cast(Of String)().ToList().FindIndex(Function(n) n.Trim = unit)
         f.qunttxt.Text = "12"
         f.pricetxt.Text = "3.5"
@@ -99,7 +99,7 @@ Public Class PharmacyTests
             Ui.Answer(Of unitfrm)(Sub(u)
                                       u.TextBox1.Text = "علبة"
                                       u.BeginInvoke(Sub()
-                                                        Ui.Press(u.TextBox1, ChrW(13))
+                                                        Ui.Press(u.TextBox1, ControlChars.Cr)
                                                         ' A unit screen left open is closed, so that the test fails and does not hang.
                                                         If u.Visible Then u.Close()
                                                     End Sub)
@@ -148,7 +148,7 @@ Public Class PharmacyTests
             Ui.Run(Sub()
                        f.Show()
                        f.itnum.Text = "8888"
-                       Ui.Press(f.itnum, ChrW(13))
+                       Ui.Press(f.itnum, ControlChars.Cr)
                    End Sub)
             Assert.Equal({"لا يوجد في الصيدلية هذه المادة"}, Ui.Messages)
             Assert.Equal("", f.itnum.Text)
@@ -165,7 +165,7 @@ Public Class PharmacyTests
             Ui.Run(Sub()
                        f.Show()
                        f.TextBox1.Text = "6601"
-                       Ui.Press(f.TextBox1, ChrW(13))
+                       Ui.Press(f.TextBox1, ControlChars.Cr)
                        Pick(f.listgrd, serial)
                        f.quntxt.Text = "0"
                        f.btnout.PerformClick()
@@ -197,7 +197,7 @@ Public Class PharmacyTests
                        f.Show()
                        For Each number As String In {"6611", "6612"}
                            f.TextBox1.Text = number
-                           Ui.Press(f.TextBox1, ChrW(13))
+                           Ui.Press(f.TextBox1, ControlChars.Cr)
                        Next
                        Pick(f.listgrd, serial)
                        f.quntxt.Text = "5"
@@ -221,7 +221,7 @@ Public Class PharmacyTests
                        f.Show()
                        For Each number As String In {"6623", "6621"}
                            f.TextBox1.Text = number
-                           Ui.Press(f.TextBox1, ChrW(13))
+                           Ui.Press(f.TextBox1, ControlChars.Cr)
                        Next
                        Pick(f.listgrd, serial)
                        f.quntxt.Text = "-3"

@@ -13,7 +13,7 @@ Public Class StudentsAndEmployeesTests
     ''' <summary>Enter in box as the message loop hands it on: first to the form's dialog keys, then to KeyPress.</summary>
     Private Sub Enter(ByVal box As Control)
         Dim key As Message = Message.Create(box.Handle, &H100, New IntPtr(Keys.Enter), IntPtr.Zero)
-        If Not box.PreProcessMessage(key) Then Ui.Press(box, ChrW(13))
+        If Not box.PreProcessMessage(key) Then Ui.Press(box, ControlChars.Cr)
     End Sub
 
     Private Sub FormOperation(ByVal healthNo As String, ByVal type As Integer, ByVal formNo As String)

@@ -16,7 +16,7 @@ Public Class VisitsTests
         Ui.Run(Sub()
                    f.Show()
                    box(f).Text = number
-                   Ui.Press(box(f), ChrW(13))
+                   Ui.Press(box(f), ControlChars.Cr)
                End Sub)
         Return f
     End Function
@@ -92,11 +92,11 @@ Public Class VisitsTests
                        f.Show()
                        For Each number As String In {"5999", "5103", "5104"}
                            f.txtEmno.Text = number
-                           Ui.Press(f.txtEmno, ChrW(13))
+                           Ui.Press(f.txtEmno, ControlChars.Cr)
                        Next
                        For Each health As String In {"5999", "5204"}
                            f.txtEmHealthno.Text = health
-                           Ui.Press(f.txtEmHealthno, ChrW(13))
+                           Ui.Press(f.txtEmHealthno, ControlChars.Cr)
                        Next
                    End Sub)
             Assert.Equal({"هذا الهذا الرقم سجل في الجامعة", "هذا الموظف ليس له سجل بالعيادة", "هذا الموظف لم يعد يعمل في الجامعة", "هذا الرقم غير موجود في العيادة", "هذا الموظف لم يعد يعمل في الجامعة"}, Ui.Messages)
