@@ -14,13 +14,11 @@ Public Class doctoremfrm
         Dim search As New EmployeeSearch
         search.ShowDialog(Me)
         Dim data As employee
-        Dim temp As String
         Dim num As Double
         ' Any failure while reading the dialog's choice ends the handler before any field is
         ' changed.
         Try
             num = search.getnumber()
-            temp = search.getname()
             search.Close()
         Catch
             Return
@@ -35,7 +33,6 @@ Public Class doctoremfrm
             Return
         End If
 
-        data = New employee
         data = mainfrm.getEmdata(num)
         With data
             Me.txtalleg.Text = .ALLERGIES
@@ -43,8 +40,8 @@ Public Class doctoremfrm
             Me.txtfamily.Text = .FAMILY_HISTORY
             Me.txtname.Text = .Name
             Me.txtphone.Text = .Phone
-            Me.txtEmno.Text = .number.ToString
-            Me.txtEmHealthno.Text = .HealthNo.ToString
+            Me.txtEmno.Text = .number
+            Me.txtEmHealthno.Text = .HealthNo
         End With
         ' Once an employee is loaded, the search inputs stay locked. Saving a visit or a leave
         ' closes the form.
@@ -102,7 +99,6 @@ Public Class doctoremfrm
             MsgBox("هذا الموظف لم يعد يعمل في الجامعة")
             Return
         End If
-        data = New employee
         data = mainfrm.getEmdata(num)
         With data
             Me.txtalleg.Text = .ALLERGIES
@@ -130,7 +126,6 @@ Public Class doctoremfrm
             Return
         End If
 
-        data = New employee
         data = mainfrm.getEmdataByhealthNo(CInt(Val(txtEmHealthno.Text)))
 
         ' A number of 0 means the lookup found no clinic record for that health number.

@@ -75,11 +75,11 @@ Public Class ph_entry_frm
         End If
     End Sub
     Private Sub refreshunit()
-        Dim item_data_table As DataTable = UniT_TABLETableAdapter1.GetData()
+        Dim unit_data_table As DataTable = UniT_TABLETableAdapter1.GetData()
 
-        For i As Integer = 0 To item_data_table.Rows.Count - 1
+        For i As Integer = 0 To unit_data_table.Rows.Count - 1
 
-            unitlst.Items.Add(item_data_table.Rows(i).Item("UNIT_NAME"))
+            unitlst.Items.Add(unit_data_table.Rows(i).Item("UNIT_NAME"))
         Next
     End Sub
     Private Sub ph_entry_frm_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load

@@ -19,9 +19,9 @@ Public Class ph_out_dist
     End Sub
     Dim listTable As DataTable
     Private Sub distbtn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles distbtn.Click
-        Dim emno As Integer
+        Dim itemNo As Integer
         Dim keyNO As Double
-        Dim unidNO As Integer
+        Dim unitNo As Integer
         Dim Qun As Integer
         Dim rowno As Integer
 
@@ -49,12 +49,12 @@ Public Class ph_out_dist
             quntxt.Focus()
             Exit Sub
         End If
-        unidNO = UNIT_TABLETableAdapter.getdatabyname(listTable.Rows(rowno)("الوحدة")).Rows(0)("UNIT_NO")
-        emno = ITEM_TABLETableAdapter.GetByName(listTable.Rows(rowno)("المادة")).Rows(0)("ITEM_NO")
+        unitNo = UNIT_TABLETableAdapter.getdatabyname(listTable.Rows(rowno)("الوحدة")).Rows(0)("UNIT_NO")
+        itemNo = ITEM_TABLETableAdapter.GetByName(listTable.Rows(rowno)("المادة")).Rows(0)("ITEM_NO")
         ' Writing off the whole amount removes the stock row outright.
         If Qun = Val(quntxt.Text) Then
             Me.AvailablE_DRUGSTableAdapter1.DeleteQuery(keyNO)
-            Me.DistrucT_PH_TABLETableAdapter1.Insert(unidNO, listTable.Rows(rowno)("الكمية"), RESONTXT.Text, appvar.user_table.Rows(0)("EM_NO"), CStr(emno), keyNO, Date.Now.Date)
+            Me.DistrucT_PH_TABLETableAdapter1.Insert(unitNo, listTable.Rows(rowno)("الكمية"), RESONTXT.Text, appvar.user_table.Rows(0)("EM_NO"), CStr(itemNo), keyNO, Date.Now.Date)
         Else
             Dim res As Decimal
             Dim ex_date As String
@@ -65,8 +65,8 @@ Public Class ph_out_dist
             ' getbuSn would return no rows.
             ex_date = AvailablE_DRUGSTableAdapter1.getbuSn(keyNO).Rows(0)("EX_DATE")
             AvailablE_DRUGSTableAdapter1.DeleteQuery(keyNO)
-            AvailablE_DRUGSTableAdapter1.Insert(CStr(emno), CStr(unidNO), res, ex_date, listTable.Rows(rowno)("السعر"), CStr(keyNO))
-            Me.DistrucT_PH_TABLETableAdapter1.Insert(unidNO, Val(quntxt.Text), RESONTXT.Text, appvar.user_table.Rows(0)("EM_NO"), CStr(emno), keyNO, Date.Now.Date)
+            AvailablE_DRUGSTableAdapter1.Insert(CStr(itemNo), CStr(unitNo), res, ex_date, listTable.Rows(rowno)("السعر"), CStr(keyNO))
+            Me.DistrucT_PH_TABLETableAdapter1.Insert(unitNo, Val(quntxt.Text), RESONTXT.Text, appvar.user_table.Rows(0)("EM_NO"), CStr(itemNo), keyNO, Date.Now.Date)
 
         End If
         MsgBox("تم الاتلاف بنجاح")

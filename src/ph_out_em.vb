@@ -15,12 +15,11 @@ Public Class ph_out_em
         Dim price As Double
         Dim deleteN As Integer
         Dim delsn As Double
-        Dim Unname As Integer
-        Dim newqun As Integer
+        Dim unitNo As Integer
+        Dim qun As Integer
         Dim expdate As String
         Dim emdata As employee
-        Dim exdate As DateTime
-        Dim pri As Decimal
+        Dim rest As Decimal
         Dim sum As Double
         ' TextBox1 is disabled only after a valid, working employee is found by either lookup, so
         ' while it is enabled no employee has been chosen yet.
@@ -36,35 +35,33 @@ Public Class ph_out_em
             ' The selected grid row's own table row gives the listTable index, also when the grid
             ' is sorted by a column.
             deleteN = listTable.Rows.IndexOf(CType(listgrd.SelectedRows(0).DataBoundItem, DataRowView).Row)
-            newqun = listTable.Rows(deleteN).Item("الكمية")
+            qun = listTable.Rows(deleteN).Item("الكمية")
             price = listTable.Rows(deleteN).Item("السعر")
             delsn = listTable.Rows(deleteN).Item("التسلسلي")
 
             ' Asking for more than the row holds is refused; an equal amount removes the whole
             ' row.
-            If newqun < Val(quntxt.Text) Then
+            If qun < Val(quntxt.Text) Then
                 MsgBox("هذه الكمية غير موجوادة")
                 quntxt.Focus()
             Else
 
-                Unname = UNIT_TABLETableAdapter.getdatabyname(listTable.Rows(deleteN).Item("الوحدة")).Rows(0).Item("UNIT_NO")
+                unitNo = UNIT_TABLETableAdapter.getdatabyname(listTable.Rows(deleteN).Item("الوحدة")).Rows(0).Item("UNIT_NO")
                 itmno = ITEM_TABLETableAdapter.GetByName(listTable.Rows(deleteN).Item("المادة")).Rows(0).Item("ITEM_NO")
 
-                If newqun = Val(quntxt.Text) Then
+                If qun = Val(quntxt.Text) Then
                     AvailablE_DRUGSTableAdapter1.DeleteQuery(delsn)
-                    exdate = Date.Now
-                    OutgoinG_EMP_PH_TABLETableAdapter1.Insert(Val(TextBox3.Text), exdate.Date, Unname, itmno, newqun, appvar.user_table.Rows(0).Item("EM_NO"), delsn)
+                    OutgoinG_EMP_PH_TABLETableAdapter1.Insert(Val(TextBox3.Text), Date.Now.Date, unitNo, itmno, qun, appvar.user_table.Rows(0).Item("EM_NO"), delsn)
                 Else
-                    pri = listTable.Rows(deleteN).Item("الكمية") - Val(quntxt.Text)
+                    rest = listTable.Rows(deleteN).Item("الكمية") - Val(quntxt.Text)
                     ' The expiry date must be read before the row is deleted, because it is reused
                     ' on the re-inserted row.
                     expdate = AvailablE_DRUGSTableAdapter1.getbuSn(delsn).Rows(0).Item("EX_DATE")
                     AvailablE_DRUGSTableAdapter1.DeleteQuery(delsn)
                     ' A partial issue replaces the row under the same serial number with the
                     ' remaining quantity, keeping its price and expiry.
-                    AvailablE_DRUGSTableAdapter1.Insert(itmno, Unname, pri, expdate, listTable.Rows(deleteN).Item("السعر"), delsn)
-                    exdate = Date.Now
-                    OutgoinG_EMP_PH_TABLETableAdapter1.Insert(Val(TextBox3.Text), exdate.Date, Unname, itmno, Val(quntxt.Text), appvar.user_table.Rows(0).Item("EM_NO"), delsn)
+                    AvailablE_DRUGSTableAdapter1.Insert(itmno, unitNo, rest, expdate, listTable.Rows(deleteN).Item("السعر"), delsn)
+                    OutgoinG_EMP_PH_TABLETableAdapter1.Insert(Val(TextBox3.Text), Date.Now.Date, unitNo, itmno, Val(quntxt.Text), appvar.user_table.Rows(0).Item("EM_NO"), delsn)
                 End If
                 emdata = mainfrm.getEmdata(Val(TextBox1.Text))
                 ' Employee share, for example 3 units at 10 with per = 0.2: 30 - 6 = 24.

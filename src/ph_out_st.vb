@@ -109,12 +109,10 @@ Public Class ph_out_st
             Exit Sub
         End If
 
-        Dim unit_no As Integer = 0
         ' Rows(0) throws if no unit or item matches the name in the row.
-        unit_no = UNIT_TABLETableAdapter.getdatabyname(listTable.Rows(tot_index).Item("الوحدة")).Rows(0).Item("UNIT_NO")
+        Dim unit_no As Integer = UNIT_TABLETableAdapter.getdatabyname(listTable.Rows(tot_index).Item("الوحدة")).Rows(0).Item("UNIT_NO")
 
-        Dim itemNo As Integer = 0
-        itemNo = ITEM_TABLETableAdapter.GetByName(listTable.Rows(tot_index).Item("المادة")).Rows(0).Item("ITEM_NO")
+        Dim itemNo As Integer = ITEM_TABLETableAdapter.GetByName(listTable.Rows(tot_index).Item("المادة")).Rows(0).Item("ITEM_NO")
 
         ' Issuing the whole quantity deletes the stock row. Otherwise the row is replaced by one
         ' holding the remainder, with the same serial, expiry date and price. For example, 10 in
