@@ -20,7 +20,7 @@ Public Class StudentsAndEmployeesTests
         Db.Execute("INSERT INTO FORM_TABLE VALUES (@p0, @p1, @p2, @p3)", New Date(2024, 3, 1), healthNo, type, formNo)
     End Sub
 
-    Private Function Forms(ByVal healthNo As String, ByVal type As Integer) As String()
+    Private Function FormNumbers(ByVal healthNo As String, ByVal type As Integer) As String()
         Return New DataSet2TableAdapters.FORM_TABLETableAdapter().operationSearch(healthNo, type).Cast(Of DataSet2.FORM_TABLERow)().Select(Function(r) r.ID_FORM.Trim()).ToArray()
     End Function
 
@@ -40,7 +40,7 @@ Public Class StudentsAndEmployeesTests
                        f.Button1.PerformClick()
                    End Sub)
             Assert.Equal({"تم اضافة النموذج بنجاح"}, Ui.Messages)
-            Assert.Equal({"71"}, Forms("4101", 1))
+            Assert.Equal({"71"}, FormNumbers("4101", 1))
         End Using
     End Sub
 
@@ -62,8 +62,8 @@ Public Class StudentsAndEmployeesTests
                 Assert.Equal({c(1), "يرجى الدخال رقم المريض"}, Ui.Messages)
             End Using
         Next
-        Assert.Empty(Forms("4102", 1))
-        Assert.Empty(Forms("0", 1))
+        Assert.Empty(FormNumbers("4102", 1))
+        Assert.Empty(FormNumbers("0", 1))
     End Sub
 
     <Fact>
@@ -79,7 +79,7 @@ Public Class StudentsAndEmployeesTests
                        f.Button1.PerformClick()
                    End Sub)
             Assert.Equal({"تم ارجاع النموذج بنجاح"}, Ui.Messages)
-            Assert.Equal({"73"}, Forms("4103", 0))
+            Assert.Equal({"73"}, FormNumbers("4103", 0))
         End Using
     End Sub
 
@@ -97,7 +97,7 @@ Public Class StudentsAndEmployeesTests
                        f.Button1.PerformClick()
                    End Sub)
             Assert.Equal({"تأكد من رقم النموذج"}, Ui.Messages)
-            Assert.Empty(Forms("4104", 0))
+            Assert.Empty(FormNumbers("4104", 0))
         End Using
     End Sub
 
@@ -164,7 +164,7 @@ Public Class StudentsAndEmployeesTests
         End Using
     End Sub
 
-    Private Function Clinic(ByVal number As String) As Integer
+    Private Function ClinicRecordCount(ByVal number As String) As Integer
         Return New DataSet2TableAdapters.CLINIC_EMP_TABLETableAdapter().numbersearch(number).Count
     End Function
 
@@ -192,7 +192,7 @@ Public Class StudentsAndEmployeesTests
                 Assert.Equal({c(1)}, Ui.Messages)
             End Using
         Next
-        Assert.Equal(0, Clinic("4202"))
+        Assert.Equal(0, ClinicRecordCount("4202"))
     End Sub
 
     <Fact>
